@@ -1,0 +1,50 @@
+Imports System.Net
+Imports System.Security.Cryptography
+Imports System.Data.SqlClient
+Imports System.Drawing.Printing
+Imports Newtonsoft.Json
+Imports System.Net.Mail
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class FrmTellaVik
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Declared WithEvents, so any handler with a Handles clause on this field follows whatever
+    ''' instance the field holds. Assigning a new WebClient moves those handlers to it. The
+    ''' initializer runs when the form is constructed, before InitializeComponent.
+    ''' </summary>
+    Private WithEvents wClient As New Net.WebClient
+
+    ''' <summary>
+    ''' No control field below refers to a live control until InitializeComponent returns, so any
+    ''' setup code that touches controls must come after this call.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' The Finally makes sure the base class still releases its window handle and child
+        ' controls even if disposing the container throws.
+        Try
+            ' When disposing is False the call comes from the finalizer, where other managed
+            ' objects may already be gone, so the container is touched only on an explicit
+            ' Dispose. The container stays Nothing when no component was ever added to it.
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            ' The base Form disposes the controls in its Controls collection, which is why they
+            ' are not disposed one by one here.
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Richiesto da Progettazione Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents StopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+End Class

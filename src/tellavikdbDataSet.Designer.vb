@@ -1,0 +1,793 @@
+Option Strict Off
+Option Explicit On
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("tellavikdbDataSet"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"),  _
+ Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+Partial Public Class tellavikdbDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Private tableconfigura As configuraDataTable
+    
+    Private tableCodiciIva As CodiciIvaDataTable
+    
+    Private tableCodiceErrore As CodiceErroreDataTable
+    
+    Private tablescontrino As scontrinoDataTable
+    
+    Private tableRigheScontrino As RigheScontrinoDataTable
+    
+    Private tableTestaScontrino As TestaScontrinoDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("configura")) Is Nothing) Then
+                MyBase.Tables.Add(New configuraDataTable(ds.Tables("configura")))
+            End If
+            If (Not (ds.Tables("CodiciIva")) Is Nothing) Then
+                MyBase.Tables.Add(New CodiciIvaDataTable(ds.Tables("CodiciIva")))
+            End If
+            If (Not (ds.Tables("CodiceErrore")) Is Nothing) Then
+                MyBase.Tables.Add(New CodiceErroreDataTable(ds.Tables("CodiceErrore")))
+            End If
+            If (Not (ds.Tables("scontrino")) Is Nothing) Then
+                MyBase.Tables.Add(New scontrinoDataTable(ds.Tables("scontrino")))
+            End If
+            If (Not (ds.Tables("RigheScontrino")) Is Nothing) Then
+                MyBase.Tables.Add(New RigheScontrinoDataTable(ds.Tables("RigheScontrino")))
+            End If
+            If (Not (ds.Tables("TestaScontrino")) Is Nothing) Then
+                MyBase.Tables.Add(New TestaScontrinoDataTable(ds.Tables("TestaScontrino")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property configura() As configuraDataTable
+        Get
+            Return Me.tableconfigura
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property CodiciIva() As CodiciIvaDataTable
+        Get
+            Return Me.tableCodiciIva
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property CodiceErrore() As CodiceErroreDataTable
+        Get
+            Return Me.tableCodiceErrore
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property scontrino() As scontrinoDataTable
+        Get
+            Return Me.tablescontrino
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property RigheScontrino() As RigheScontrinoDataTable
+        Get
+            Return Me.tableRigheScontrino
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property TestaScontrino() As TestaScontrinoDataTable
+        Get
+            Return Me.tableTestaScontrino
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As tellavikdbDataSet = CType(MyBase.Clone,tellavikdbDataSet)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("configura")) Is Nothing) Then
+                MyBase.Tables.Add(New configuraDataTable(ds.Tables("configura")))
+            End If
+            If (Not (ds.Tables("CodiciIva")) Is Nothing) Then
+                MyBase.Tables.Add(New CodiciIvaDataTable(ds.Tables("CodiciIva")))
+            End If
+            If (Not (ds.Tables("CodiceErrore")) Is Nothing) Then
+                MyBase.Tables.Add(New CodiceErroreDataTable(ds.Tables("CodiceErrore")))
+            End If
+            If (Not (ds.Tables("scontrino")) Is Nothing) Then
+                MyBase.Tables.Add(New scontrinoDataTable(ds.Tables("scontrino")))
+            End If
+            If (Not (ds.Tables("RigheScontrino")) Is Nothing) Then
+                MyBase.Tables.Add(New RigheScontrinoDataTable(ds.Tables("RigheScontrino")))
+            End If
+            If (Not (ds.Tables("TestaScontrino")) Is Nothing) Then
+                MyBase.Tables.Add(New TestaScontrinoDataTable(ds.Tables("TestaScontrino")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableconfigura = CType(MyBase.Tables("configura"),configuraDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableconfigura) Is Nothing) Then
+                Me.tableconfigura.InitVars
+            End If
+        End If
+        Me.tableCodiciIva = CType(MyBase.Tables("CodiciIva"),CodiciIvaDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableCodiciIva) Is Nothing) Then
+                Me.tableCodiciIva.InitVars
+            End If
+        End If
+        Me.tableCodiceErrore = CType(MyBase.Tables("CodiceErrore"),CodiceErroreDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableCodiceErrore) Is Nothing) Then
+                Me.tableCodiceErrore.InitVars
+            End If
+        End If
+        Me.tablescontrino = CType(MyBase.Tables("scontrino"),scontrinoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablescontrino) Is Nothing) Then
+                Me.tablescontrino.InitVars
+            End If
+        End If
+        Me.tableRigheScontrino = CType(MyBase.Tables("RigheScontrino"),RigheScontrinoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableRigheScontrino) Is Nothing) Then
+                Me.tableRigheScontrino.InitVars
+            End If
+        End If
+        Me.tableTestaScontrino = CType(MyBase.Tables("TestaScontrino"),TestaScontrinoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableTestaScontrino) Is Nothing) Then
+                Me.tableTestaScontrino.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub InitClass()
+        Me.DataSetName = "tellavikdbDataSet"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/tellavikdbDataSet.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableconfigura = New configuraDataTable()
+        MyBase.Tables.Add(Me.tableconfigura)
+        Me.tableCodiciIva = New CodiciIvaDataTable()
+        MyBase.Tables.Add(Me.tableCodiciIva)
+        Me.tableCodiceErrore = New CodiceErroreDataTable()
+        MyBase.Tables.Add(Me.tableCodiceErrore)
+        Me.tablescontrino = New scontrinoDataTable()
+        MyBase.Tables.Add(Me.tablescontrino)
+        Me.tableRigheScontrino = New RigheScontrinoDataTable()
+        MyBase.Tables.Add(Me.tableRigheScontrino)
+        Me.tableTestaScontrino = New TestaScontrinoDataTable()
+        MyBase.Tables.Add(Me.tableTestaScontrino)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeconfigura() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeCodiciIva() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeCodiceErrore() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializescontrino() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeRigheScontrino() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeTestaScontrino() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As tellavikdbDataSet = New tellavikdbDataSet()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class configuraDataTable
+        Inherits Global.System.Data.TypedTableBase(Of configuraRow)
+        
+        Private columnID As Global.System.Data.DataColumn
+        
+        Private columnDescrizione As Global.System.Data.DataColumn
+        
+        Private columnPartitaIva As Global.System.Data.DataColumn
+        
+        Private columnapiKey As Global.System.Data.DataColumn
+        
+        Private columnPassword As Global.System.Data.DataColumn
+        
+        Private columnservices As Global.System.Data.DataColumn
+        
+        Private columnpercorso As Global.System.Data.DataColumn
+        
+        Private columnnumero As Global.System.Data.DataColumn
+        
+        Private columnprefisso As Global.System.Data.DataColumn
+        
+        Private columnnote As Global.System.Data.DataColumn
+        
+        Private columnscadenza As Global.System.Data.DataColumn
+        
+        Private columnlicenza As Global.System.Data.DataColumn
+        
+        Private columnreferente As Global.System.Data.DataColumn
+        
+        Private columncontatto As Global.System.Data.DataColumn
+        
+        Private columntempo As Global.System.Data.DataColumn
+        
+        Private columnStampante As Global.System.Data.DataColumn
+        
+        Private columnTipoStampnate As Global.System.Data.DataColumn
+        
+        Private columnColonne As Global.System.Data.DataColumn
+        
+        Private columnCaratteri As Global.System.Data.DataColumn
+        
+        Private columnDescrizione2 As Global.System.Data.DataColumn
+        
+        Private columnIndirizzo As Global.System.Data.DataColumn
+        
+        Private columncap As Global.System.Data.DataColumn
+        
+        Private columnLocalita As Global.System.Data.DataColumn
+        
+        Private columnProvincia As Global.System.Data.DataColumn
+        
+        Private columnCortesia As Global.System.Data.DataColumn
+        
+        Private columnCortesia1 As Global.System.Data.DataColumn
+        
+        Private columnNumeratore As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "configura"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DescrizioneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescrizione
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PartitaIvaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPartitaIva
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property apiKeyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnapiKey
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PasswordColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPassword
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property servicesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnservices
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property percorsoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpercorso
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property numeroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnumero
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property prefissoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnprefisso
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property noteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnote
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property scadenzaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnscadenza
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property licenzaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnlicenza
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property referenteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnreferente
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property contattoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncontatto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property tempoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntempo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property StampanteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStampante
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TipoStampnateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipoStampnate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ColonneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnColonne
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CaratteriColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCaratteri
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Descrizione2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescrizione2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IndirizzoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIndirizzo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property capColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncap
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LocalitaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLocalita
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ProvinciaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProvincia
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CortesiaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCortesia
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Cortesia1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCortesia1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NumeratoreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumeratore
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As configuraRow
+            Get
+                Return CType(Me.Rows(index),configuraRow)
+            End Get
+        End Property
+        
+        Public Event configuraRowChanging As configuraRowChangeEventHandler
+        
+        Public Event configuraRowChanged As configuraRowChangeEventHandler
+        
+        Public Event configuraRowDeleting As configuraRowChangeEventHandler
+        
+        Public Event configuraRowDeleted As configuraRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddconfiguraRow(ByVal row As configuraRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddconfiguraRow( _
+                    ByVal Descrizione As String,  _
+                    ByVal PartitaIva As String,  _
+                    ByVal apiKey As String,  _
+                    ByVal Password As String,  _
+                    ByVal services As String,  _
+                    ByVal percorso As String,  _
+                    ByVal numero As Integer,  _
+                    ByVal prefisso As String,  _
+                    ByVal note As String,  _
+                    ByVal scadenza As Date,  _
+                    ByVal licenza As String,  _
+                    ByVal referente As String,  _
+                    ByVal contatto As String,  _
+                    ByVal tempo As Integer,  _
+                    ByVal Stampante As String,  _
+                    ByVal TipoStampnate As String,  _
+                    ByVal Colonne As Integer,  _
+                    ByVal Caratteri As String,  _
+                    ByVal Descrizione2 As String,  _
+                    ByVal Indirizzo As String,  _
+                    ByVal cap As String,  _
+                    ByVal Localita As String,  _
+                    ByVal Provincia As String,  _
+                    ByVal Cortesia As String,  _
+                    ByVal Cortesia1 As String,  _
+                    ByVal Numeratore As Integer) As configuraRow
+            Dim rowconfuraRow As configuraRow = CType(Me.NewRow,configuraRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, Descrizione, PartitaIva, apiKey, Password, services, percorso, numero, prefisso, note, scadenza, licenza, referente, contatto, tempo, Stampante, TipoStampnate, Colonne, Caratteri, Descrizione2, Indirizzo, cap, Localita, Provincia, Cortesia, Cortesia1, Numeratore}
+            rowconfuraRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowconfuraRow)
+            Return rowconfuraRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByID(ByVal ID As Integer) As configuraRow
+            Return CType(Me.Rows.Find(New Object() {ID}),configuraRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As configuraDataTable = CType(MyBase.Clone,configuraDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New configuraDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnID = MyBase.Columns("ID")
+            Me.columnDescrizione = MyBase.Columns("Descrizione")
+            Me.columnPartitaIva = MyBase.Columns("PartitaIva")
+            Me.columnapiKey = MyBase.Columns("apiKey")
+            Me.columnPassword = MyBase.Columns("Password")
+            Me.columnservices = MyBase.Columns("services")
+            Me.columnpercorso = MyBase.Columns("percorso")
+            Me.columnnumero = MyBase.Columns("numero")
+            Me.columnprefisso = MyBase.Columns("prefisso")
+            Me.columnnote = MyBase.Columns("note")
+            Me.columnscadenza = MyBase.Columns("scadenza")
+            Me.columnlicenza = MyBase.Columns("licenza")
+            Me.columnreferente = MyBase.Columns("referente")
+            Me.columncontatto = MyBase.Columns("contatto")
+            Me.columntempo = MyBase.Columns("tempo")
+            Me.columnStampante = MyBase.Columns("Stampante")
+            Me.columnTipoStampnate = MyBase.Columns("TipoStampnate")
+            Me.columnColonne = MyBase.Columns("Colonne")
+            Me.columnCaratteri = MyBase.Columns("Caratteri")
+            Me.columnDescrizione2 = MyBase.Columns("Descrizione2")
+            Me.columnIndirizzo = MyBase.Columns("Indirizzo")
+            Me.columncap = MyBase.Columns("cap")
+            Me.columnLocalita = MyBase.Columns("Localita")
+            Me.columnProvincia = MyBase.Columns("Provincia")
+            Me.columnCortesia = MyBase.Columns("Cortesia")
+            Me.columnCortesia1 = MyBase.Columns("Cortesia1")
+            Me.columnNumeratore = MyBase.Columns("Numeratore")
+        End Sub
+        
+    End Class
+    
+End Class
