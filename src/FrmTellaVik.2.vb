@@ -145,7 +145,7 @@ Partial Public Class FrmTellaVik
 
         ' Date parts are joined without zero padding, so the length of the id varies with the
         ' time.
-        Dim NewId = prefisso & Year(Now) & Month(Date.Now) & Day(Date.Now) & Hour(Now) & Minute(Now) & Second(Now)
+        Dim NewId = prefisso & Year(Now) & Month(Date.Now) & DateAndTime.Day(Date.Now) & Hour(Now) & Minute(Now) & Second(Now)
         Dim OidID = NewId
 
         Dim StrFilev = StrFile

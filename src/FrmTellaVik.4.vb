@@ -13,7 +13,7 @@ Partial Public Class FrmTellaVik
     End Sub
 
     Private Sub BtuInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtuInfo.Click
-        TxtRisposta.Text = InviaDati(PI, "info")
+        TxtRisposta.Text = Azioni.InviaDati(PI, "info")
         leggirisposta(TxtRisposta.Text, "info")
     End Sub
 

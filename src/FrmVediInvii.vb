@@ -115,10 +115,10 @@ Public Class FrmVediInvii
             mese = Month(data_reset).ToString & "-"
         End If
         'imposto i giorni
-        If Day(data_reset) < 10 Then
-            giorno = "0" & Day(data_reset).ToString
+        If DateAndTime.Day(data_reset) < 10 Then
+            giorno = "0" & DateAndTime.Day(data_reset).ToString
         Else
-            giorno = Day(data_reset).ToString
+            giorno = DateAndTime.Day(data_reset).ToString
         End If
         data_reset = anno & mese & giorno
         Dim msgbox_confema As String
