@@ -23,10 +23,10 @@ Partial Public Class FrmTellaVik
 
     Private Sub Aggiorna()
         Dim file As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\tellavik\TellaVikAgg.zip"
-        Dim Agg As String = "https://updates.example/public/file/aggiornamenti/TellaVikAgg.zip"
+        Dim Agg As String = My.Settings.IndirizzoPacchetto
         Dim ris As String
         Try
-            Dim vers As String = verificaversione("https://updates.example/public/file/aggiornamenti/tellavik.php")
+            Dim vers As String = verificaversione(My.Settings.IndirizzoVersione)
             ' This is a plain string comparison with the assembly version. Any extra character in
             ' the response makes them differ.
             If vers = My.Application.Info.Version.ToString Then

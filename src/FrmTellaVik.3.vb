@@ -186,7 +186,7 @@ a:                  i = i + 1
         Dim testo As String
 
         For Each file In imageFiles
-            testo = file.ToString
+            testo = file.Name
             If Microsoft.VisualBasic.Left(testo, 7) = "xonxoff" Then
                 Thread.Sleep(900)
                 ReadFirstLine(testo)
@@ -201,7 +201,7 @@ a:                  i = i + 1
         Dim testo As String
         LstFile.Items.Clear()
         For Each file In imageFiles
-            testo = file.ToString
+            testo = file.Name
             If Microsoft.VisualBasic.Left(testo, 7) = "xonxoff" Then
                 LstFile.Items.Add(testo)
             End If
@@ -307,7 +307,7 @@ a:                  i = i + 1
         ' Store the name and URL of the file.
         Dim risp As String
         Dim address As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\tellavik\TellaVikAgg.zip"
-        Dim url As New System.Uri("http://www.updates-server.example/public/file/aggiornamenti/TellaVikAgg.zip")
+        Dim url As New System.Uri(My.Settings.IndirizzoDownload)
         If ServerArmato = 1 Then
             ShowInTaskbar = False
             Hide()

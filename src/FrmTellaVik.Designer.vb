@@ -791,7 +791,7 @@ Partial Class FrmTellaVik
         'LblPrefisso
         '
         Me.LblPrefisso.AutoSize = True
-        Me.LblPrefisso.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ConfiguraBindingSource, "percorso", True))
+        Me.LblPrefisso.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ConfiguraBindingSource, "prefisso", True))
         Me.LblPrefisso.Location = New System.Drawing.Point(533, 19)
         Me.LblPrefisso.Name = "LblPrefisso"
         Me.LblPrefisso.Size = New System.Drawing.Size(39, 13)

@@ -23,6 +23,18 @@ Partial Public Class FrmTellaVik
         InitializeComponent()
     End Sub
 
+    Private Caricato As Boolean = False
+
+    ''' <summary>
+    ''' Mono raises Load again each time the window handle is recreated, as a change of
+    ''' ShowInTaskbar does (AttivaServer, BtuChiudi); .NET raises it once. Form1_Load runs once.
+    ''' </summary>
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        If Caricato Then Exit Sub
+        Caricato = True
+        MyBase.OnLoad(e)
+    End Sub
+
     'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

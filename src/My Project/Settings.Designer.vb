@@ -19,6 +19,30 @@ Namespace My
                 Return CType(Me("tellavikdbConnectionString"), String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://updates.example/public/file/aggiornamenti/tellavik.php")> _
+        Public ReadOnly Property IndirizzoVersione() As String
+            Get
+                Return CType(Me("IndirizzoVersione"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://updates.example/public/file/aggiornamenti/TellaVikAgg.zip")> _
+        Public ReadOnly Property IndirizzoPacchetto() As String
+            Get
+                Return CType(Me("IndirizzoPacchetto"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.updates-server.example/public/file/aggiornamenti/TellaVikAgg.zip")> _
+        Public ReadOnly Property IndirizzoDownload() As String
+            Get
+                Return CType(Me("IndirizzoDownload"), String)
+            End Get
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
