@@ -123,6 +123,9 @@ Public MustInherit Class Banco
                 Do While lettore.Read()
                     Dim riga(lettore.FieldCount - 1) As Object
                     lettore.GetValues(riga)
+                    For i = 0 To riga.Length - 1
+                        If TypeOf riga(i) Is Single OrElse TypeOf riga(i) Is Double Then riga(i) = Math.Round(CDbl(riga(i)), 2)
+                    Next
                     righe.Add(riga)
                 Loop
             End Using
