@@ -461,9 +461,9 @@ a:                  i = i + 1
         DataCreaZip = ""
         Numero = 0
         Numeratore = ""
+        Numero = LblNumeratore.Text
         Try
             JSO = JObject.Parse(json)
-            Numero = LblNumeratore.Text
             GrpBoxInfo.Visible = False
             GrpInfo.Visible = False
             PnlResponse.Visible = False

@@ -89,6 +89,8 @@ Partial Public Class FrmTellaVik
             LstFile.Enabled = True
             TimerVal.Enabled = True
             BtuTimer.Enabled = True
+            NumeratoreVal.Enabled = True
+            BtuNumeratore.Enabled = True
             BtuSetUp.Enabled = True
             GrpBox.Enabled = True
             BtuInviaFile.Enabled = True

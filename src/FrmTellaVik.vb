@@ -21,6 +21,7 @@ Partial Public Class FrmTellaVik
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        StampaMono.Usa(PrtDocumento, PrtErrore, PrtOpen, PrtRicevuta)
     End Sub
 
     Private Caricato As Boolean = False

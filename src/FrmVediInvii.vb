@@ -21,7 +21,7 @@ Public Class FrmVediInvii
         Me.RigheScontrinoTableAdapter.Fill(Me.TellavikdbDataSet.RigheScontrino)
         Me.TestaScontrinoTableAdapter.Fill(Me.TellavikdbDataSet.TestaScontrino)
         Me.ConfiguraTableAdapter.Fill(Me.TellavikdbDataSet.configura)
-
+        StampaMono.Usa(PrtDocumento)
     End Sub
 
     ''' <summary>
