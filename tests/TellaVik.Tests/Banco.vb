@@ -30,6 +30,7 @@ Public MustInherit Class Banco
         Invii = Cartella & "invii/"
         Directory.CreateDirectory(Invii)
         AppDomain.CurrentDomain.SetData("DataDirectory", Cartella)
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
         Azioni.NumeroScontrino = ""
         Azioni.AggiornaGo = 0
         If Stub Is Nothing Then AvviaStub()

@@ -39,9 +39,9 @@ Public Class InvioTests
         Dim fogli = Stampe(4)
         Assert.Contains("CAFFE", fogli(1))
         Assert.Contains("TOTALE COMPLESSIVO", fogli(1))
-        Assert.Contains("3.75", fogli(1))
+        Assert.Contains("3,75", fogli(1))
         Assert.Contains("PIZZA", fogli(3))
-        Assert.Contains("2.00", fogli(3))
+        Assert.Contains("2,00", fogli(3))
     End Sub
 
     <Fact>
