@@ -496,6 +496,7 @@ a:                  i = i + 1
                     PrtOpen.Print()
                     PrtDocumento.Print()
                     PrtDocumento.Print()
+                    TxtFile.Text = ""
                     If ServerArmato = 1 Then
                         DeleteScontrino()
                         Thread.Sleep(1000)

@@ -45,14 +45,17 @@ Public Class InvioTests
     End Sub
 
     <Fact>
-    Public Sub RifiutoStampaLErrore()
-        Dim principale = InviaAMano(chiave:="sbagliata")
-        Assert.Equal({101L, "Credenziali di accesso non valide (apiKey o password)"}, Esegui("SELECT errore, risposta FROM scontrino WHERE numero = 2").Single())
-        Assert.False(principale.PnlResponse.Visible)
-        Dim fogli = Stampe(4)
-        Assert.Equal(2, fogli(0).Split({"ATTENZIONE, INVIO ERRATO"}, StringSplitOptions.None).Length - 1)
-        Assert.Contains("Credenziali di accesso", fogli(0))
-        Assert.Contains("CAFFE", fogli(3))
+    Public Sub RifiutoStampaLErroreEPassaOltre()
+        Configura(chiave:="sbagliata")
+        Scontrino("xonxoff01.txt", Vendita)
+        Dim principale = Avvia()
+        Attendi(Function() Not File.Exists(Invii & "xonxoff01.txt"))
+        Dim fogli = Stampe(5)
+        Assert.Equal({101L, "Credenziali di accesso non valide (apiKey o password)"}, Esegui("SELECT errore, risposta FROM scontrino").Single())
+        Assert.Equal(2, fogli(1).Split({"ATTENZIONE, INVIO ERRATO"}, StringSplitOptions.None).Length - 1)
+        Assert.Contains("Credenziali di accesso", fogli(1))
+        Assert.Contains("CAFFE", fogli(4))
+        Assert.Equal("", principale.TxtFile.Text)
     End Sub
 
     <Fact>
