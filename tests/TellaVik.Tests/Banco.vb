@@ -22,6 +22,7 @@ Public MustInherit Class Banco
     Protected ReadOnly Messaggi As New List(Of String)
     Protected Risposta As DialogResult = DialogResult.OK
     Protected Anteprime As Integer = 0
+    Private AttesaAnteprima As Integer = 0
     Private ReadOnly Chiudi As New Timer With {.Interval = 100}
     Private ReadOnly PdfPrima As HashSet(Of String)
 
@@ -64,8 +65,11 @@ Public MustInherit Class Banco
                 Messaggi.Add(CStr(finestra.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(finestra)))
                 finestra.DialogResult = Risposta
             ElseIf TypeOf finestra Is PrintPreviewDialog AndAlso finestra.Visible Then
-                Anteprime += 1
-                finestra.Close()
+                AttesaAnteprima += 1
+                If AttesaAnteprima Mod 10 = 0 Then
+                    Anteprime += 1
+                    finestra.Close()
+                End If
             End If
         Next
     End Sub
