@@ -780,6 +780,7 @@ Partial Class FrmVediInvii
         '
         'DbGridRigheScontrino
         '
+        Me.DbGridRigheScontrino.AllowUserToAddRows = False
         Me.DbGridRigheScontrino.AutoGenerateColumns = False
         Me.DbGridRigheScontrino.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DbGridRigheScontrino.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn1, Me.DescrizioneDataGridViewTextBoxColumn1, Me.IDScontrinoDataGridViewTextBoxColumn, Me.NScontrinoDataGridViewTextBoxColumn, Me.IvaDataGridViewTextBoxColumn, Me.PrezzoDataGridViewTextBoxColumn, Me.ImportoDataGridViewTextBoxColumn, Me.QuantitaDataGridViewTextBoxColumn, Me.IvaRigaDataGridViewTextBoxColumn})
@@ -850,6 +851,7 @@ Partial Class FrmVediInvii
         '
         'DbGridTestaScontrino
         '
+        Me.DbGridTestaScontrino.AllowUserToAddRows = False
         Me.DbGridTestaScontrino.AutoGenerateColumns = False
         Me.DbGridTestaScontrino.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DbGridTestaScontrino.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn2, Me.IDScontrinoDataGridViewTextBoxColumn1, Me.ProgressivoDataGridViewTextBoxColumn1, Me.NScontrinoDataGridViewTextBoxColumn1, Me.SubTotaleDataGridViewTextBoxColumn, Me.TotaleDataGridViewTextBoxColumn, Me.DiCuiIvaDataGridViewTextBoxColumn, Me.ContanteDataGridViewTextBoxColumn, Me.RestoDataGridViewTextBoxColumn, Me.LotteriaDataGridViewTextBoxColumn, Me.DataDataGridViewTextBoxColumn1, Me.NonRiscossoDataGridViewTextBoxColumn, Me.MessaggiDataGridViewTextBoxColumn, Me.ElettronicoDataGridViewTextBoxColumn})

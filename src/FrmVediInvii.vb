@@ -416,9 +416,9 @@ Public Class FrmVediInvii
         schontrinofont = New Font(vnomefontstampa, offset_font_descrizione, FontStyle.Regular)
 
         '''STAMPO TUTTA LA TABELLA DELLE DESCRIZIONI DEGLI ARTICOLI
-        For i As Integer = 0 To DbGridRigheScontrino.Rows.Count - 2
-            ' The loop stops at Count - 2 because this grid lets users add rows, so its last row
-            ' is the empty new-row placeholder and not a real line of the receipt. Cells 1, 5, 6
+        For i As Integer = 0 To DbGridRigheScontrino.Rows.Count - 1
+            ' As in FrmTellaVik the grid has no new-row placeholder (Mono's grid drops the rows
+            ' refilled under one), so every row is a line of the receipt. Cells 1, 5, 6
             ' and 7 are Descrizione, Prezzo, Importo and Quantita, in the grid's column order.
             descrizione = Mid(DbGridRigheScontrino.Rows(i).Cells(1).Value, 1, profileX)
             prezzo = FormatNumber(DbGridRigheScontrino.Rows(i).Cells(6).Value, 2).ToString

@@ -10,11 +10,15 @@ CREATE TABLE CodiciIva (
     Codice TEXT, ID INTEGER PRIMARY KEY AUTOINCREMENT, Iva TEXT, ValoreIva REAL);
 CREATE TABLE CodiceErrore (
     Codice DOUBLE, Descrizione TEXT, ID INTEGER PRIMARY KEY AUTOINCREMENT, note TEXT);
+-- The date boxes of FrmVediInvii take no NULL under Mono: a date not yet set is 01/12/1900,
+-- the placeholder that the program itself writes.
 CREATE TABLE scontrino (
-    ID INTEGER PRIMARY KEY AUTOINCREMENT, descrizione TEXT, data DATETIME, ora DATETIME,
+    ID INTEGER PRIMARY KEY AUTOINCREMENT, descrizione TEXT,
+    data DATETIME DEFAULT '1900-12-01 00:00:00', ora DATETIME DEFAULT '1900-12-01 00:00:00',
     progressivo TEXT, numero INTEGER, idinvio TEXT, righescontrino TEXT, righeinvio TEXT,
-    risposta TEXT, errore INTEGER, datainvio DATETIME, totale TEXT, annullato BOOLEAN,
-    progressivoann TEXT, dataann DATETIME, note TEXT, IDScontrino INTEGER);
+    risposta TEXT, errore INTEGER, datainvio DATETIME DEFAULT '1900-12-01 00:00:00', totale TEXT,
+    annullato BOOLEAN, progressivoann TEXT, dataann DATETIME DEFAULT '1900-12-01 00:00:00',
+    note TEXT, IDScontrino INTEGER);
 CREATE TABLE RigheScontrino (
     ID INTEGER PRIMARY KEY AUTOINCREMENT, Descrizione TEXT, IDScontrino INTEGER,
     NScontrino INTEGER, iva TEXT, Prezzo DOUBLE, Importo REAL, Quantita REAL, IvaRiga REAL);

@@ -104,10 +104,10 @@ Public MustInherit Class Banco
         Return principale
     End Function
 
-    ''' <summary>A click (or a double click) on an enabled control, as a person gives it.</summary>
+    ''' <summary>A click (or another event: a double click, a window brought to the front) on an enabled control, as a person gives it.</summary>
     Protected Shared Sub Clicca(ByVal controllo As Control, Optional ByVal evento As String = "OnClick")
         Assert.True(controllo.Enabled, controllo.Name & " disattivato")
-        Dim argomenti As Object = If(evento = "OnClick", EventArgs.Empty, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
+        Dim argomenti As Object = If(evento.Contains("Mouse"), New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0), EventArgs.Empty)
         controllo.GetType().GetMethod(evento, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {argomenti.GetType()}, Nothing).Invoke(controllo, {argomenti})
         Application.DoEvents()
     End Sub
