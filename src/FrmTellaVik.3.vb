@@ -316,6 +316,7 @@ a:                  i = i + 1
             If risp = vbYes Then
                 If AggiornaGo = 1 Then
                     If My.Computer.Network.IsAvailable() Then
+                        My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\tellavik")
                         wClient.DownloadFileAsync(url, address)
                     Else
                         Application.Exit()

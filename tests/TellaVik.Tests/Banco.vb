@@ -34,7 +34,7 @@ Public MustInherit Class Banco
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
         Azioni.NumeroScontrino = ""
         Azioni.AggiornaGo = 0
-        If Stub Is Nothing Then AvviaStub()
+        AvviaStub()
         AddHandler Chiudi.Tick, AddressOf ChiudiFinestre
         Chiudi.Start()
         PdfPrima = New HashSet(Of String)(Pdf())
@@ -138,9 +138,10 @@ Public MustInherit Class Banco
         Return righe
     End Function
 
+    Private Shared ReadOnly UscitaPdf As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+
     Private Shared Function Pdf() As String()
-        Dim uscita As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Return If(Directory.Exists(uscita), Directory.GetFiles(uscita, "*.pdf"), New String() {})
+        Return If(Directory.Exists(UscitaPdf), Directory.GetFiles(UscitaPdf, "*.pdf"), New String() {})
     End Function
 
     ''' <summary>Waits for n prints made since the test began; gives their text in print order.</summary>
