@@ -36,8 +36,9 @@ Public Class FrmVediInvii
     ''' Cell indexes follow the column order given in the designer, not the order shown on screen.
     ''' Column 0 is ID and column 17 is the hidden IDScontrino. The table is refilled to the clicked
     ''' ID, and LblId then receives the IDScontrino that the print routine converts to an Integer.
+    ''' Both handlers follow the cell's click: Mono raises no content click for text cells.
     ''' </summary>
-    Private Sub DtGridScontrini_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DtGridScontrini.CellContentClick
+    Private Sub DtGridScontrini_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DtGridScontrini.CellClick
         Dim vdescrizione_informazione As String = ""
 
         Dim id, val, vriga_selezionata, vcella_selezionata As Integer
@@ -53,7 +54,7 @@ Public Class FrmVediInvii
     End Sub
 
     '************************SELEZIONE SCONTRINO**********************
-    Private Sub DtGridScontrini_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DtGridScontrini.CellContentDoubleClick
+    Private Sub DtGridScontrini_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DtGridScontrini.CellDoubleClick
         ' The bound controls already show the current row. OK or KO comes from errore, and any
         ' cancellation progressivo then overrides either with ANN, so this order sets the
         ' precedence.

@@ -17,7 +17,7 @@ Public Class VediInviiTests
         Clicca(vedi, "OnActivated")
         Attendi(Function() vedi.DtGridScontrini.Rows.Count > 0)
         vedi.DtGridScontrini.CurrentCell = vedi.DtGridScontrini.Rows(0).Cells(1)
-        For Each evento In {"OnCellContentClick", "OnCellContentDoubleClick"}
+        For Each evento In {"OnCellClick", "OnCellDoubleClick"}
             GetType(DataGridView).GetMethod(evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vedi.DtGridScontrini, {New DataGridViewCellEventArgs(1, 0)})
         Next
         Assert.Equal("2", vedi.LblId.Text)
