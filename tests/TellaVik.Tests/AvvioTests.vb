@@ -7,7 +7,7 @@ Public Class AvvioTests
         Attendi(Function() My.MyProject.Forms.FrnConfigura.Visible)
         Dim riga = Esegui("SELECT numero, Numeratore, tempo, Colonne, Caratteri FROM configura").Single()
         Assert.Equal({1L, 1L, 5L, 80L, "46"}, riga)
-        Assert.Equal({"Creata cartella di default"}, Messaggi.Distinct())
+        Assert.Equal({"Creata cartella di default"}, Messaggi)
         Assert.Equal(0, Azioni.ServerArmato)
     End Sub
 End Class
