@@ -95,6 +95,14 @@ Public Class ServizioStub
             Return Errore(101, "Credenziali di accesso non valide (apiKey o password)")
         End If
         Dim oggi As String = Date.Now.ToString("yyyy-MM-dd")
+        Dim documento As JObject = Nothing
+        If parti(0) <> "info" Then
+            Try
+                documento = JObject.Parse(corpo)
+            Catch ex As Exception
+                Return Errore(102, "Richiesta non leggibile: " & ex.Message)
+            End Try
+        End If
         Select Case parti(0)
             Case "info"
                 Return New JObject(New JProperty("errorCode", 0), New JProperty("errorMessage", "OK"),
@@ -107,12 +115,6 @@ Public Class ServizioStub
                                    New JProperty("idFiscale", If(parti.Length > 3, parti(3), "")),
                                    New JProperty("indirizzo", Opzione("indirizzo")))
             Case "smartsale"
-                Dim documento As JObject
-                Try
-                    documento = JObject.Parse(corpo)
-                Catch ex As Exception
-                    Return Errore(102, "Documento non leggibile: " & ex.Message)
-                End Try
                 Dim righe As JArray = TryCast(documento("dettaglio"), JArray)
                 If righe Is Nothing OrElse righe.Count = 0 Then Return Errore(103, "Dettaglio del documento vuoto")
                 Dim totale As Decimal = -Importo(documento, "scontoAbbuono")
@@ -124,25 +126,22 @@ Public Class ServizioStub
                     pagato += Importo(documento, pagamento)
                 Next
                 If pagato < totale Then Return Errore(104, "Pagamenti (" & pagato & ") inferiori al totale (" & totale & ")")
-                Ultimo += 1
-                Dim progressivo As String = "DCW" & Date.Now.Year & "/" & Ultimo.ToString("0000")
+                Dim progressivo As String = Numera()
                 Documenti(progressivo) = totale
                 Return Accettato("Documento accettato", progressivo, oggi, totale)
             Case Else
-                Dim richiesta As JObject
-                Try
-                    richiesta = JObject.Parse(corpo)
-                Catch ex As Exception
-                    Return Errore(102, "Richiesta non leggibile: " & ex.Message)
-                End Try
-                Dim progressivo As String = richiesta.Value(Of String)("progressivo")
+                Dim progressivo As String = documento.Value(Of String)("progressivo")
                 If progressivo Is Nothing OrElse Not Documenti.ContainsKey(progressivo) Then Return Errore(105, "Documento " & progressivo & " non trovato")
                 If Annullati.Contains(progressivo) Then Return Errore(106, "Documento " & progressivo & " già annullato")
-                If Importo(richiesta, "totale") <> Documenti(progressivo) Then Return Errore(107, "Totale non corrispondente al documento " & progressivo)
+                If Importo(documento, "totale") <> Documenti(progressivo) Then Return Errore(107, "Totale non corrispondente al documento " & progressivo)
                 Annullati.Add(progressivo)
-                Ultimo += 1
-                Return Accettato("Annullamento accettato", "DCW" & Date.Now.Year & "/" & Ultimo.ToString("0000"), oggi, Documenti(progressivo))
+                Return Accettato("Annullamento accettato", Numera(), oggi, Documenti(progressivo))
         End Select
+    End Function
+
+    Private Function Numera() As String
+        Ultimo += 1
+        Return "DCW" & Date.Now.Year & "/" & Ultimo.ToString("0000")
     End Function
 
     Private Shared Function Accettato(ByVal messaggio As String, ByVal progressivo As String, ByVal data As String, ByVal totale As Decimal) As JObject
