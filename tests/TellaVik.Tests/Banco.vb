@@ -42,6 +42,12 @@ Public MustInherit Class Banco
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Chiudi.Stop()
+        ChiudiForme()
+        Directory.Delete(Cartella, True)
+    End Sub
+
+    ''' <summary>Closes the program's forms, as quitting it does; the next Avvia starts it anew.</summary>
+    Protected Shared Sub ChiudiForme()
         My.MyProject.Forms.FrmVediInvii = Nothing
         My.MyProject.Forms.FrnConfigura = Nothing
         My.MyProject.Forms.FrmTellaVik = Nothing

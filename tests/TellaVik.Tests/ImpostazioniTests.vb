@@ -26,7 +26,7 @@ Public Class ImpostazioniTests
                      Esegui("SELECT Descrizione, services, percorso, prefisso, scadenza, Colonne FROM configura").Single())
         Assert.Equal(Servizio, Azioni.services)
 
-        Dispose()
+        ChiudiForme()
         Dim principale = Avvia()
         Assert.Equal({"Bar Roma", "01234567890", ApiKey, Servizio, Invii, "BAR", "58"},
                      {principale.LblDenominazione.Text, principale.LblPartitaIva.Text, principale.LblApiKey.Text, principale.LblServices.Text,
