@@ -36,6 +36,21 @@ Partial Public Class FrmTellaVik
         MyBase.OnLoad(e)
     End Sub
 
+    ''' <summary>
+    ''' Mono also sets each bound control again from the configura row as it was loaded when the
+    ''' handle is recreated (ShowInTaskbar in AttivaServer(0)), which took the counters
+    ''' (NumeratoreVal, LblNumeratore) and TimerVal back; .NET leaves the controls as they are.
+    ''' Their values are written into the row first.
+    ''' </summary>
+    Protected Overrides Sub OnHandleDestroyed(ByVal e As EventArgs)
+        If RecreatingHandle Then
+            For Each legame As Binding In BindingContext(ConfiguraBindingSource).Bindings
+                legame.WriteValue()
+            Next
+        End If
+        MyBase.OnHandleDestroyed(e)
+    End Sub
+
     'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

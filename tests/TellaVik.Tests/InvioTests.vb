@@ -95,4 +95,19 @@ Public Class InvioTests
         Assert.Equal({7L, 40L}, Esegui("SELECT tempo, numero FROM configura").Single())
         Assert.Equal({"Aggiornamento avvenuto con successo", "Aggiornamento avvenuto con successo"}, Messaggi)
     End Sub
+    <Fact>
+    Public Sub DopoDisattivaIlDocumentoSeguenteNonSovrascriveIlPrecedente()
+        Configura()
+        Scontrino("xonxoff01.txt", """ACQUA""100H1R", "100H1T")
+        Dim principale = Avvia()
+        Attendi(Function() Not File.Exists(Invii & "xonxoff01.txt"))
+        Stampe(2)
+        Dim primo = Esegui("SELECT descrizione, progressivo, numero, IDScontrino FROM scontrino").Single()
+        Clicca(principale.BtuRearmServer)
+        Scontrino("xonxoff02.txt", """CAFFE""120H1R", "120H1T")
+        Clicca(principale.BtuTuttiFile)
+        principale.LstFile.SelectedItem = "xonxoff02.txt"
+        Assert.Equal({primo, New Object() {"xonxoff02.txt", DBNull.Value, CLng(primo(2)) + 1, CLng(primo(3)) + 1}},
+                     Esegui("SELECT descrizione, progressivo, numero, IDScontrino FROM scontrino ORDER BY numero"))
+    End Sub
 End Class
