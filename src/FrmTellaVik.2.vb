@@ -386,7 +386,6 @@ Partial Public Class FrmTellaVik
             If Scontoabbuono.Length > 0 Then
                 Prezzo = Prezzo - Scontoabbuono
                 PippoStrTot = PippoStrTot & """scontoAbbuono"":""" & Replace(Scontoabbuono, ",", ".") & """," & vbNewLine
-                VarScontoAbbuono = VarScontoAbbuono - Scontoabbuono
             End If
 
             If Payment.Length > 0 Then

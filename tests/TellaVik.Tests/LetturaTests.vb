@@ -44,6 +44,16 @@ Public Class LetturaTests
     End Sub
 
     <Fact>
+    Public Sub AbbuonoToltoUnaVoltaDalResto()
+        Configura()
+        Scontrino("xonxoff06.txt", """PANINO""2*350H2R", """ACQUA""100H1R", "=50H", "1000H1T")
+        Avvia()
+        Attendi(Function() Not File.Exists(Invii & "xonxoff06.txt"))
+        Assert.Matches("Resto +2,50", Stampe(2)(1))
+        Assert.Equal({7.5, 10.0, 2.5}, Esegui("SELECT Totale, Contante, Resto FROM TestaScontrino").Single())
+    End Sub
+
+    <Fact>
     Public Sub TestoStampaIlPreconto()
         Leggi("xonxoff03.txt", "j", """Tavolo 4 coperti 2"";", """2 Pizze margherita"";")
         Assert.False(File.Exists(Invii & "xonxoff03.txt"))
