@@ -231,7 +231,7 @@ Partial Public Class FrmTellaVik
                     End If
 
                     If prod(5).Length > 0 Then
-                        ' Fields 5, 7 and 8 all overwrite Pagam. The last one present, on the last
+                        ' Fields 5, 7, 8 and 9 all overwrite Pagam. The last one present, on the last
                         ' line that has it, wins.
                         Pagam = prod(5)
                     End If
@@ -253,12 +253,11 @@ Partial Public Class FrmTellaVik
                         Pagam = Payment
                     End If
 
-                    ' Field 9 also replaces Payment, so when both are present the later
-                    ' "pagamentoElettronico" shows the field-9 amount.
+                    ' Field 9 is the ticket amount, kept apart from the electronic Payment.
                     If prod(9).Length > 0 Then
                         Dim tempe = CInt(prod(9)) / 100
                         PagD = tempe.ToString
-                        Payment = PagD
+                        Pagam = PagD
                     End If
 
                     If prod(10).Length > 0 Then
@@ -398,8 +397,8 @@ Partial Public Class FrmTellaVik
 
             If PagD.Length <> 0 Then
                 PippoStrTot = PippoStrTot & """pagamentoTicket"":""" & Replace(PagD, ",", ".") & """," & vbNewLine
-                ImportoPagato = Payment
-                ImportoPagatoN = Prezzo - PagD
+                ImportoPagato = ImportoPagato + PagD
+                ImportoPagatoN = Prezzo - ImportoPagato
                 VarScontoAbbuono = VarScontoAbbuono - PagD
             End If
 

@@ -148,7 +148,7 @@ a:                  i = i + 1
                 i = 1
                 Do
                     i = i + 1
-                    If Mid(riga, i, 1) = "H" Then Exit Do
+                    If Mid(riga, i, 1) = "H" Or i > riga.Length Then Exit Do
                     Colore1 = Colore1 & Mid(riga, i, 1)
                     strChar = ""
                 Loop
@@ -158,7 +158,7 @@ a:                  i = i + 1
                 i = 0
                 Do
                     i = i + 1
-                    If Mid(riga, i, 1) = "H" Then Exit Do
+                    If Mid(riga, i, 1) = "H" Or i >= riga.Length Then Exit Do
                     Campo12 = Campo12 & Mid(riga, i, 1)
                 Loop
                 CarFinale = Mid(riga, riga.Length - 1, 1)
@@ -312,7 +312,7 @@ a:                  i = i + 1
             ShowInTaskbar = False
             Hide()
         Else
-            risp = MsgBox("Si procede alla disattivazione del servizio di invio", vbQuestion + vbYesNo + vbCritical, "Gestione Applicazione")
+            risp = MsgBox("Si procede alla disattivazione del servizio di invio", vbQuestion + vbYesNo, "Gestione Applicazione")
             If risp = vbYes Then
                 If AggiornaGo = 1 Then
                     If My.Computer.Network.IsAvailable() Then
@@ -541,7 +541,7 @@ a:                  i = i + 1
                     Exit Sub
                 Case "smartsale"
                     Progressivo = JSO.Item("progressivo").ToString
-                    If data <> "" Then
+                    If JSO.Item("data") IsNot Nothing Then
                         data = JSO.Item("data").ToString
                     Else
                         data = Now()

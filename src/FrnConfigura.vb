@@ -43,8 +43,12 @@ Public Class FrnConfigura
         If IsDate(TxtScadenza.Text) = False Then
             TxtScadenza.Text = "31/12/2199"
         End If
-        If (Mid(TxtServices.Text, TxtServices.Text.Length, 1)) <> "/" Then
+        If TxtServices.Text.Length > 0 AndAlso (Mid(TxtServices.Text, TxtServices.Text.Length, 1)) <> "/" Then
             TxtServices.Text = TxtServices.Text & "/"
+        End If
+        ' An empty column count defaults to the 80-column pairing, as in BtuSelezionaStampante.
+        If TxtColonne.Text.Length = 0 Then
+            TxtColonne.Text = "80" : TxtCaratteri.Text = "46"
         End If
         ' CDate and CInt throw here if the expiry date or column count cannot be converted, so the
         ' steps above must leave TxtScadenza holding a valid date.
@@ -53,7 +57,7 @@ Public Class FrnConfigura
         ' Refilling reloads the bound text boxes from the saved row before the values are copied
         ' into Azioni below.
         ConfiguraTableAdapter.Fill(TellavikdbDataSet.configura)
-        If Mid(TxtPercorso.Text, TxtPercorso.Text.Length, 1) <> "\" Then
+        If TxtPercorso.Text.Length > 0 AndAlso Mid(TxtPercorso.Text, TxtPercorso.Text.Length, 1) <> "\" Then
             TxtPercorso.Text = TxtPercorso.Text & "\"
         End If
         Azioni.Percorso = TxtPercorso.Text

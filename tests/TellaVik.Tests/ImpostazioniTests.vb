@@ -39,6 +39,23 @@ Public Class ImpostazioniTests
     End Sub
 
     <Fact>
+    Public Sub SalvataggioConCampiVuoti()
+        Configura()
+        Dim principale = Avvia()
+        Clicca(principale.BtuRearmServer)
+        Esegui("UPDATE configura SET Colonne = NULL")
+        Clicca(principale.BtuSetUp)
+        Dim impostazioni As FrnConfigura = My.MyProject.Forms.FrnConfigura
+        impostazioni.TabControl1.SelectedIndex = 1
+        impostazioni.TxtServices.Text = ""
+        impostazioni.TabControl1.SelectedIndex = 2
+        impostazioni.TxtPercorso.Text = ""
+        Clicca(impostazioni.BtuSalva)
+        Assert.Equal({"", "", 80L}, Esegui("SELECT services, percorso, Colonne FROM configura").Single())
+        Assert.Equal({"", ""}, {Azioni.services, Azioni.Percorso})
+    End Sub
+
+    <Fact>
     Public Sub ValoreMancanteApreLeImpostazioni()
         Configura()
         Esegui("UPDATE configura SET apiKey = ''")

@@ -69,6 +69,24 @@ Public Class InvioTests
     End Sub
 
     <Fact>
+    Public Sub AccettatoSenzaDataRegistraLInvio()
+        Dim servizio As New Net.HttpListener()
+        servizio.Prefixes.Add("http://127.0.0.1:18766/")
+        servizio.Start()
+        Dim risposta = Task.Run(Sub()
+                                    Dim contesto = servizio.GetContext()
+                                    Dim corpo = Text.Encoding.UTF8.GetBytes("{""errorCode"":0,""errorMessage"":""Documento accettato"",""progressivo"":""DCW2026/0009"",""totale"":""3.75""}")
+                                    contesto.Response.OutputStream.Write(corpo, 0, corpo.Length)
+                                    contesto.Response.Close()
+                                End Sub)
+        Dim principale = InviaAMano("http://127.0.0.1:18766/")
+        servizio.Close()
+        Assert.Equal({"DCW2026/0009", "3.75", 0L, "Documento accettato"}, Esegui("SELECT progressivo, totale, errore, risposta FROM scontrino WHERE numero = 2").Single())
+        Assert.Equal("DCW2026/0009", principale.Lblprogressivo.Text)
+        Assert.True(File.Exists(Invii & "xonxoff01.txt"))
+    End Sub
+
+    <Fact>
     Public Sub InfoMostraIlConto()
         Configura()
         Dim principale = Avvia()

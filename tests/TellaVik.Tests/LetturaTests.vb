@@ -54,6 +54,14 @@ Public Class LetturaTests
     End Sub
 
     <Fact>
+    Public Sub RigheSenzaHNonBloccanoLaLettura()
+        Dim principale As FrmTellaVik = My.MyProject.Forms.FrmTellaVik
+        Dim campi = Task.Run(Function() {principale.JsonCrea("=50"), principale.JsonCrea("1T")})
+        Assert.True(campi.Wait(5000), "JsonCrea non termina")
+        Assert.Equal("50", campi.Result(0).Split(";"c)(6))
+    End Sub
+
+    <Fact>
     Public Sub TestoStampaIlPreconto()
         Leggi("xonxoff03.txt", "j", """Tavolo 4 coperti 2"";", """2 Pizze margherita"";")
         Assert.False(File.Exists(Invii & "xonxoff03.txt"))
