@@ -150,13 +150,20 @@ Public Class FrmVediInvii
 
     ''' <summary>
     ''' The reply must be a JSON object carrying errorCode and errorMessage. A missing key makes the
-    ''' indexer return Nothing, and ToString then throws.
+    ''' indexer return Nothing, and ToString then throws. A reply that is not JSON, such as the
+    ''' error text of an unreachable service, is shown as the error and nothing is recorded.
     ''' </summary>
     Private Sub leggirisposta(ByVal risposta As String, ByVal operazione As String, ByVal progressivo As String)
 
         'elabora messagigio JSON dall'API
         Dim json2decode As String = risposta
-        Dim jo As JObject = JObject.Parse(json2decode)
+        Dim jo As JObject
+        Try
+            jo = JObject.Parse(json2decode)
+        Catch ex As Newtonsoft.Json.JsonReaderException
+            MsgBox(risposta, MsgBoxStyle.Critical, "Gestione errori")
+            Exit Sub
+        End Try
         Dim errorMessage As String = ""
         Dim errorCode As String = ""
         Dim deviceName As String = ""

@@ -50,6 +50,11 @@ Public Class VediInviiTests
         Assert.Equal("OK", vedi.LblAdE.Text)
         Assert.Equal({New Object() {"xonxoff01.txt", 0L, DBNull.Value}, New Object() {"cancelsmartsale", 107L, DBNull.Value}},
                      Esegui("SELECT descrizione, errore, progressivoann FROM scontrino ORDER BY ID"))
+        Azioni.services = "http://127.0.0.1:9/"
+        Clicca(vedi.BtuAnnullaInvio)
+        Assert.Contains("refused", Messaggi.Last())
+        Assert.Equal("OK", vedi.LblAdE.Text)
+        Assert.Equal(2, Esegui("SELECT * FROM scontrino").Count)
     End Sub
 
     <Fact>
