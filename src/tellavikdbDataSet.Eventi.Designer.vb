@@ -1,3 +1,6 @@
+Option Strict Off
+Option Explicit On
+
 Partial Public Class tellavikdbDataSet
     Inherits Global.System.Data.DataSet
     
@@ -19,8 +22,31 @@ Partial Public Class tellavikdbDataSet
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Public Delegate Sub TestaScontrinoRowChangeEventHandler(ByVal sender As Object, ByVal e As TestaScontrinoRowChangeEvent)
     
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class configuraRowChangeEvent
         Inherits Global.System.EventArgs
+        
+        Private eventRow As configuraRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As configuraRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As configuraRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
