@@ -11,34 +11,31 @@ Partial Public Class FrmTellaVik
         Dim c As Integer
         Dim strChar As String
         Dim strCharProc As String
-        Dim DescrArt As String
-        Dim PrezSenzaIva As String
+        Dim CodiceLotteria As String
+        Dim Quantita As String
         Dim AliquotaIva As String
         Dim Id As String
-        Dim Testo As String
+        Dim QuantitaSconto As String
         Dim DescrReparto As String
-        Dim ComponenteOccasionale As String
-        Dim Colore1 As String
-        Dim Colore2 As String
-        Dim Campo1 As String
-        Dim Campo2 As String
-        Dim Campo3 As String
-        Dim Campo4 As String
-        Dim Campo5 As String
-        Dim Campo12 As String
-        Dim CarFinale As String
+        Dim Prezzo As String
+        Dim Abbuono As String
+        Dim Contante As String
+        Dim Elettronico As String
+        Dim Ticket As String
+        Dim NumeroTicket As String
+        Dim NonRiscossoPrestazioni As String
+        Dim NonRiscossoCredito As String
+        Dim Pagamento As String
+        Dim TipoPagamento As String
         Dim Intestazione As String
         Dim Comando As String
-        Dim Start As Integer
         Dim Exit1 As Integer
         Dim Exit2 As Integer
-        Dim PathRed As String
-        Dim Idtotreakres As String
-        Dim VDicitura As String
+        Dim ScontoPercentuale As String
+        Dim ValoreSconto As String
 
-        PathRed = ""
-        Idtotreakres = ""
-        VDicitura = ""
+        ScontoPercentuale = ""
+        ValoreSconto = ""
         If riga.Contains("j") And riga.Length = 1 Then
             J = 1
         End If
@@ -53,7 +50,7 @@ Partial Public Class FrmTellaVik
                     i = i + 1
                     c = Asc(Mid(riga, i, 1))
                     If c = 34 Then Exit Do
-                    DescrArt = DescrArt & Chr(c)
+                    CodiceLotteria = CodiceLotteria & Chr(c)
                 Loop
                 Exit1 = 1
             ElseIf J = 1 Then
@@ -68,7 +65,7 @@ Partial Public Class FrmTellaVik
                 i = i + 1
                 c = Asc(Mid(riga, i, 1))
                 If c = 42 Then Exit Do
-                Idtotreakres = Idtotreakres & Chr(c)
+                ScontoPercentuale = ScontoPercentuale & Chr(c)
             Loop
             Exit1 = 1
         End If
@@ -89,7 +86,7 @@ a:                  i = i + 1
                         If Asc(strChar) = 42 Then
                             Exit Do
                         End If
-                        Testo = Testo & Mid(riga, i, 1)
+                        QuantitaSconto = QuantitaSconto & Mid(riga, i, 1)
                     Loop
                     Do
                         i = i + 1
@@ -97,7 +94,7 @@ a:                  i = i + 1
                         If Asc(strChar) = 72 Then
                             Exit Do
                         End If
-                        VDicitura = VDicitura & Mid(riga, i, 1)
+                        ValoreSconto = ValoreSconto & Mid(riga, i, 1)
                     Loop
                 End If
             Loop
@@ -108,18 +105,15 @@ a:                  i = i + 1
             If Mid(riga, i, 1) = "R" Then
                 i = 0
                 Exit2 = 0
-                Start = 0
                 Do While i <> riga.Length
                     i = i + 1
                     strChar = Mid(riga, i, 1)
                     If Asc(strChar) = 34 Then
                         If Exit2 = 0 Then
                             Exit2 = 1
-                            Start = 0
                             Continue Do
                         Else
                             Exit2 = 0
-                            Start = 1
                             Exit Do
                         End If
                     End If
@@ -130,10 +124,10 @@ a:                  i = i + 1
                     strCharProc = Mid(riga, i, 1)
                     Select Case strCharProc
                         Case "*"
-                            PrezSenzaIva = Id
+                            Quantita = Id
                             Id = ""
                         Case "H"
-                            ComponenteOccasionale = Id
+                            Prezzo = Id
                             Id = ""
                         Case "R"
                             AliquotaIva = Id
@@ -149,7 +143,7 @@ a:                  i = i + 1
                 Do
                     i = i + 1
                     If Mid(riga, i, 1) = "H" Or i > riga.Length Then Exit Do
-                    Colore1 = Colore1 & Mid(riga, i, 1)
+                    Abbuono = Abbuono & Mid(riga, i, 1)
                     strChar = ""
                 Loop
             End If
@@ -159,25 +153,24 @@ a:                  i = i + 1
                 Do
                     i = i + 1
                     If Mid(riga, i, 1) = "H" Or i >= riga.Length Then Exit Do
-                    Campo12 = Campo12 & Mid(riga, i, 1)
+                    Pagamento = Pagamento & Mid(riga, i, 1)
                 Loop
-                CarFinale = Mid(riga, riga.Length - 1, 1)
-                If CarFinale = "1" Then
-                    Colore2 = Campo12
+                TipoPagamento = Mid(riga, riga.Length - 1, 1)
+                If TipoPagamento = "1" Then
+                    Contante = Pagamento
                 End If
-                If CarFinale = "2" Then
-                    Campo1 = Campo12
+                If TipoPagamento = "2" Then
+                    Elettronico = Pagamento
                 End If
-                If CarFinale = "3" Then
-                    Campo1 = Campo12
+                If TipoPagamento = "3" Then
+                    Elettronico = Pagamento
                 End If
-                If CarFinale = "4" Then
-                    Campo5 = Campo12
+                If TipoPagamento = "4" Then
+                    NonRiscossoCredito = Pagamento
                 End If
             End If
         End If
-        JsonCrea = DescrReparto & ";" & ComponenteOccasionale & ";" & PrezSenzaIva & ";" & AliquotaIva & ";" & Idtotreakres & ";" & Campo12 & ";" & Colore1 & ";" & Colore2 & ";" & Campo1 & ";" & Campo2 & ";" & Campo3 & ";" & Campo4 & ";" & Campo5 & ";" & DescrArt & ";" & Testo & ";" & VDicitura & ";" & Intestazione & ";" & Comando
-        i = 0
+        JsonCrea = DescrReparto & ";" & Prezzo & ";" & Quantita & ";" & AliquotaIva & ";" & ScontoPercentuale & ";" & Pagamento & ";" & Abbuono & ";" & Contante & ";" & Elettronico & ";" & Ticket & ";" & NumeroTicket & ";" & NonRiscossoPrestazioni & ";" & NonRiscossoCredito & ";" & CodiceLotteria & ";" & QuantitaSconto & ";" & ValoreSconto & ";" & Intestazione & ";" & Comando
     End Function
     Public Sub VerificaFile()
         Dim dir As DirectoryInfo = New DirectoryInfo(Percorso)

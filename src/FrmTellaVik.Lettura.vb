@@ -56,9 +56,7 @@ Partial Public Class FrmTellaVik
 
     Private Sub ReadFile(ByVal StrFileName As String)
         Dim StrRecord As String = ""
-        Dim StrFile As String = StrFileName
-        Dim PercorsoF = Percorso
-        Dim JsonString As String = ""
+        Dim RigaCampi As String = ""
         Dim prod() As String
         ' A bound of 10 gives 11 slots, indexes 0 to 10.
         Dim TitoloKey(10) As String
@@ -66,48 +64,43 @@ Partial Public Class FrmTellaVik
         Dim TitoloQty(10) As String
         Dim TitoloIva(10) As String
         Dim TitoloScontoP(10) As String
-        Dim z_string(10) As String
         Dim TitoloRepart(10) As String
-        Dim x_string(10) As Double
         Dim ImportoPagatoN As Double = 0
         Dim NomeKey As String = ""
-        Dim Stringa As String = ""
         Dim NomeCodeIva As String = ""
-        Dim Struttura As String
         Dim Scontoabbuono As String = ""
-        Dim pincodetest As Integer
-        Dim ImpostaAperta As Double = 0
+        Dim DettaglioAperto As Integer
+        Dim ScontoPercentuale As Double = 0
         Dim ImportoPagato As Double = 0
         Dim Pagam As String = ""
         Dim Payment As String = ""
         Dim NumeroTicket As String = ""
         Dim Prezzo As Double
-        Dim WX As String = ""
+        Dim Lotteria As String = ""
         Dim Codicelotteria As String = ""
-        Dim PrezzoComplex As Double = 0
+        Dim ScontoQuantita As Double = 0
         Dim PagI As String = ""
         Dim PagD As String = ""
         Dim Contante As String = ""
-        Dim NonRiscossoPrest As Double = 0
+        Dim NonRiscosso As Double = 0
         Dim NonRiscossoCrea As String = ""
-        Dim Resto As Double = 0
-        Dim PrestStr As String = ""
-        Dim j_starts As Integer
+        Dim ImportoContante As Double = 0
+        Dim Messaggi As String = ""
+        Dim UltimoProdotto As Integer
         Dim TitoloProdQty As Double = 0
         Dim TitoloPrice2 As Double = 0
-        Dim IxT As Double = 0
+        Dim ImportoRiga As Double = 0
         Dim scontoxtot As Double = 0
-        Dim VarScontoAbbuono As Double = 0
+        Dim Resto As Double = 0
         Dim iptot As Double
-        Dim BoolVarApriParola As Integer
         Dim f_linee As Integer
         Dim prefisso As String
 
-        If StrFile.Length = 0 Then
+        If StrFileName.Length = 0 Then
             Exit Sub
         End If
 
-        f_linee = File.ReadAllLines(PercorsoF & StrFile).Length
+        f_linee = File.ReadAllLines(Percorso & StrFileName).Length
 
 
         'AUMENTO DI 1 IL CONTATORE DELLO SCONTRINO E MEMORIZZO
@@ -118,26 +111,23 @@ Partial Public Class FrmTellaVik
         LblNumeratore.Text = idscontrino.ToString()
 
 
-        ' ReDim to f_linee gives f_linee + 1 slots. With at most one product per line, j_starts
-        ' stays in range.
+        ' ReDim to f_linee gives f_linee + 1 slots. With at most one product per line,
+        ' UltimoProdotto stays in range.
         If f_linee > 10 Then
             ReDim TitoloKey(f_linee)
             ReDim TitoloPrice(f_linee)
             ReDim TitoloQty(f_linee)
             ReDim TitoloIva(f_linee)
             ReDim TitoloScontoP(f_linee)
-            ReDim z_string(f_linee)
             ReDim TitoloRepart(f_linee)
-            ReDim x_string(f_linee)
         End If
 
-        Dim fsFileStream As New FileStream(PercorsoF & StrFile, FileMode.Open)
+        Dim fsFileStream As New FileStream(Percorso & StrFileName, FileMode.Open)
 
         'VARIABILI INIZIALI A ZERO
         Prezzo = 0
-        j_starts = -1
-        pincodetest = 0
-        BoolVarApriParola = 0
+        UltimoProdotto = -1
+        DettaglioAperto = 0
 
 
         prefisso = LblPrefisso.Text
@@ -145,16 +135,14 @@ Partial Public Class FrmTellaVik
 
         ' Date parts are joined without zero padding, so the length of the id varies with the
         ' time.
-        Dim NewId = prefisso & Year(Now) & Month(Date.Now) & DateAndTime.Day(Date.Now) & Hour(Now) & Minute(Now) & Second(Now)
-        Dim OidID = NewId
+        Dim OidID = prefisso & Year(Now) & Month(Date.Now) & DateAndTime.Day(Date.Now) & Hour(Now) & Minute(Now) & Second(Now)
 
-        Dim StrFilev = StrFile
-        LblNomeFile.Text = StrFile
+        LblNomeFile.Text = StrFileName
         TxtFile.Text = ""
         TxtScontrino.Text = ""
-        Dim PippoStrTot = ""
-        PippoStrTot = "{" & vbNewLine
-        PippoStrTot = PippoStrTot & """oid"":""" & OidID & """," & vbNewLine
+        Dim StrJson = ""
+        StrJson = "{" & vbNewLine
+        StrJson = StrJson & """oid"":""" & OidID & """," & vbNewLine
 
 
         'UPDATE DEL NUMERATORE
@@ -179,38 +167,34 @@ Partial Public Class FrmTellaVik
 
                     ' Each line must yield at least 18 fields, indexes 0 to 17, once split on ';'.
                     ' A shorter line raises IndexOutOfRangeException and stops the whole receipt.
-                    JsonString = JsonCrea(StrRecord)
-                    TxtScontrino.Text = TxtScontrino.Text & JsonString & vbNewLine
-                    Struttura = JsonString
-
-
-
-                    prod = Struttura.Split(";"c)
-                    ImpostaAperta = 0
+                    RigaCampi = JsonCrea(StrRecord)
+                    TxtScontrino.Text = TxtScontrino.Text & RigaCampi & vbNewLine
+                    prod = RigaCampi.Split(";"c)
+                    ScontoPercentuale = 0
 
 
                     'SE PRODOTTO è DIVERSO DA ZERO
                     If prod(0).Length > 0 Then
-                        j_starts = j_starts + 1
-                        TitoloKey(j_starts) = prod(0)
-                        TitoloPrice(j_starts) = prod(1)
-                        TitoloQty(j_starts) = 1
-                        If prod(2).Length > 0 Then TitoloQty(j_starts) = prod(2)
+                        UltimoProdotto = UltimoProdotto + 1
+                        TitoloKey(UltimoProdotto) = prod(0)
+                        TitoloPrice(UltimoProdotto) = prod(1)
+                        TitoloQty(UltimoProdotto) = 1
+                        If prod(2).Length > 0 Then TitoloQty(UltimoProdotto) = prod(2)
                         ' Field 1 is a price in cents and field 2 a quantity, defaulting to 1.
                         ' iptot is the line total in euros: 250 cents times 2 over 100 gives 5. It
                         ' keeps the value of the latest product for the percentage discount.
-                        iptot = TitoloPrice(j_starts) * TitoloQty(j_starts) / 100
-                        TitoloIva(j_starts) = prod(3)
+                        iptot = TitoloPrice(UltimoProdotto) * TitoloQty(UltimoProdotto) / 100
+                        TitoloIva(UltimoProdotto) = prod(3)
                         ' Converts the stored cents to euros: "250" becomes 2.5. Text-to-number
                         ' conversions here follow the current culture.
-                        TitoloPrice(j_starts) = (FormatNumber(CInt(TitoloPrice(j_starts)), 2) / 100).ToString
+                        TitoloPrice(UltimoProdotto) = (FormatNumber(CInt(TitoloPrice(UltimoProdotto)), 2) / 100).ToString
                     End If
 
                     'SCONTO TOTALE SU IMPORTO CON IVA
                     If prod(4).Length > 0 Then
                         ' Field 4 is a percentage of iptot: 10 on a total of 5 gives 0.5.
                         Dim scontoiva = CInt(prod(4)) / 100 * iptot
-                        ImpostaAperta = scontoiva.ToString
+                        ScontoPercentuale = scontoiva.ToString
                     End If
 
 
@@ -218,16 +202,16 @@ Partial Public Class FrmTellaVik
                         ' The discount here is fields 14 and 15 multiplied and divided by 100: 3
                         ' and 50 give 1.5.
                         Dim maggqty = CInt(prod(14)) * CInt(prod(15)) / 100
-                        PrezzoComplex = maggqty.ToString
+                        ScontoQuantita = maggqty.ToString
                     End If
 
                     ' Both amounts become the discount of the product read most recently and are
                     ' then reset, so they apply to one product only. A discount field must follow
-                    ' a product line, because j_starts is -1 before the first one.
-                    If ImpostaAperta + PrezzoComplex > 0 Then
-                        TitoloScontoP(j_starts) = FormatNumber(ImpostaAperta + PrezzoComplex, 2).ToString
-                        ImpostaAperta = 0
-                        PrezzoComplex = 0
+                    ' a product line, because UltimoProdotto is -1 before the first one.
+                    If ScontoPercentuale + ScontoQuantita > 0 Then
+                        TitoloScontoP(UltimoProdotto) = FormatNumber(ScontoPercentuale + ScontoQuantita, 2)
+                        ScontoPercentuale = 0
+                        ScontoQuantita = 0
                     End If
 
                     If prod(5).Length > 0 Then
@@ -237,59 +221,52 @@ Partial Public Class FrmTellaVik
                     End If
 
                     If prod(6).Length > 0 Then
-                        Dim temp = CInt(prod(6)) / 100
-                        Scontoabbuono = temp.ToString
+                        Scontoabbuono = (CInt(prod(6)) / 100).ToString
                     End If
 
 
                     If prod(7).Length > 0 Then
-                        Contante = FormatNumber(CInt(prod(7)) / 100, 2).ToString
+                        Contante = FormatNumber(CInt(prod(7)) / 100, 2)
                         Pagam = Contante
                     End If
 
                     If prod(8).Length > 0 Then
-                        Dim tempe = CInt(prod(8)) / 100
-                        Payment = tempe.ToString
+                        Payment = (CInt(prod(8)) / 100).ToString
                         Pagam = Payment
                     End If
 
                     ' Field 9 is the ticket amount, kept apart from the electronic Payment.
                     If prod(9).Length > 0 Then
-                        Dim tempe = CInt(prod(9)) / 100
-                        PagD = tempe.ToString
+                        PagD = (CInt(prod(9)) / 100).ToString
                         Pagam = PagD
                     End If
 
                     If prod(10).Length > 0 Then
-                        Dim tempe = CInt(prod(10)) / 100
-                        NumeroTicket = tempe.ToString
+                        NumeroTicket = (CInt(prod(10)) / 100).ToString
                     End If
 
                     If prod(11).Length > 0 Then
-                        Dim tempe = CInt(prod(11)) / 100
-                        PagI = tempe.ToString
+                        PagI = (CInt(prod(11)) / 100).ToString
                     End If
 
                     If prod(12).Length > 0 Then
-                        Dim tempe = CInt(prod(12)) / 100
-                        NonRiscossoCrea = tempe.ToString
+                        NonRiscossoCrea = (CInt(prod(12)) / 100).ToString
                     End If
 
                     If prod(13).Length > 0 Then
                         Codicelotteria = prod(13)
-                        BoolVarApriParola = 1
                     End If
 
                     If prod(16).Length > 0 Then
                         ' Fields 16 and 17 come quoted. Mid from 2 with length - 2 strips the
                         ' first and last character, so a value needs at least two characters.
-                        PrestStr = PrestStr & Mid(prod(16), 2, prod(16).Length - 2)
+                        Messaggi = Messaggi & Mid(prod(16), 2, prod(16).Length - 2)
                     End If
 
                     If prod(17).Length > 0 Then
                         ' A department line that comes before any product is stored in slot 1.
-                        If j_starts < 0 Then j_starts = 1
-                        TitoloRepart(j_starts) = Mid(prod(17), 2, prod(17).Length - 2)
+                        If UltimoProdotto < 0 Then UltimoProdotto = 1
+                        TitoloRepart(UltimoProdotto) = Mid(prod(17), 2, prod(17).Length - 2)
 
                     End If
 
@@ -300,21 +277,21 @@ Partial Public Class FrmTellaVik
         End Try
 
 
-        For z As Integer = 0 To j_starts
+        For z As Integer = 0 To UltimoProdotto
             If Not String.IsNullOrEmpty(TitoloKey(z)) Then
-                If pincodetest = 0 Then
-                    PippoStrTot = PippoStrTot & """dettaglio"":[" & vbNewLine
-                    pincodetest = 1
+                If DettaglioAperto = 0 Then
+                    StrJson = StrJson & """dettaglio"":[" & vbNewLine
+                    DettaglioAperto = 1
                 End If
-                PippoStrTot = PippoStrTot & "{" & vbNewLine
+                StrJson = StrJson & "{" & vbNewLine
 
                 If TitoloQty(z).Length > 0 Then
-                    PippoStrTot = PippoStrTot & """quantità"":""" & Replace(TitoloQty(z), ",", ".") & """," & vbNewLine
+                    StrJson = StrJson & """quantità"":""" & Replace(TitoloQty(z), ",", ".") & """," & vbNewLine
                     TitoloProdQty = TitoloQty(z)
                 End If
 
                 If TitoloKey(z).Length > 0 Then
-                    PippoStrTot = PippoStrTot & """descrizione"":""" & TitoloKey(z) & """," & vbNewLine
+                    StrJson = StrJson & """descrizione"":""" & TitoloKey(z) & """," & vbNewLine
                     NomeKey = TitoloKey(z)
                 End If
 
@@ -322,13 +299,13 @@ Partial Public Class FrmTellaVik
                     ' The running total adds quantity times price, rounded to 2 decimals at each
                     ' step.
                     Prezzo = FormatNumber(Prezzo + TitoloQty(z) * TitoloPrice(z), 2)
-                    PippoStrTot = PippoStrTot & """prezzo"":""" & Replace(TitoloPrice(z), ",", ".") & """," & vbNewLine
+                    StrJson = StrJson & """prezzo"":""" & Replace(TitoloPrice(z), ",", ".") & """," & vbNewLine
                     TitoloPrice2 = TitoloPrice(z)
                 End If
 
                 If TitoloScontoP(z) = vbNullString = False Then
                     Prezzo = Prezzo - FormatNumber(TitoloScontoP(z), 2)
-                    PippoStrTot = PippoStrTot & """valoresconto"":""" & Replace(TitoloScontoP(z), ",", ".") & """," & vbNewLine
+                    StrJson = StrJson & """valoresconto"":""" & Replace(TitoloScontoP(z), ",", ".") & """," & vbNewLine
                     scontoxtot = TitoloScontoP(z)
                 End If
 
@@ -337,17 +314,16 @@ Partial Public Class FrmTellaVik
                     ' The VAT code is looked up with "R" appended. The code then reads the result
                     ' from TxtCodeiceIva, which must reflect the row just selected.
                     CodiciIvaTableAdapter.SelezioneIva(TellavikdbDataSet.CodiciIva, TitoloIva(z) & "R")
-                    PippoStrTot = PippoStrTot & """codiceIva"":""" & TxtCodeiceIva.Text & """" & vbNewLine
+                    StrJson = StrJson & """codiceIva"":""" & TxtCodeiceIva.Text & """" & vbNewLine
                     NomeCodeIva = TxtCodeiceIva.Text
-                    Stringa = Stringa & NomeCodeIva & "=Da estrapolare" & vbNewLine
                 End If
 
-                PippoStrTot = PippoStrTot & "},"
+                StrJson = StrJson & "},"
 
                 If TitoloProdQty > 1 Then
-                    IxT = TitoloPrice2 * TitoloProdQty
+                    ImportoRiga = TitoloPrice2 * TitoloProdQty
                 Else
-                    IxT = TitoloPrice2
+                    ImportoRiga = TitoloPrice2
                 End If
 
                 If scontoxtot > 0 Then
@@ -357,7 +333,7 @@ Partial Public Class FrmTellaVik
             End If
 
             'SCRIVO LE RIGHE SU TABELLA  RIGHESCONTRINO
-            RigheScontrinoTableAdapter.Insert(NomeKey, idscontrino, NumeroScontrino, NomeCodeIva, TitoloPrice2, IxT, TitoloProdQty, 0)
+            RigheScontrinoTableAdapter.Insert(NomeKey, idscontrino, NumeroScontrino, NomeCodeIva, TitoloPrice2, ImportoRiga, TitoloProdQty, 0)
 
             ' Department rows carry only a description, with all amounts zero.
             If TitoloRepart(z) <> "" Then
@@ -370,77 +346,77 @@ Partial Public Class FrmTellaVik
             End If
 
 
-            TxtFile.Text = TxtFile.Text & PippoStrTot
+            TxtFile.Text = TxtFile.Text & StrJson
 
-            PippoStrTot = ""
+            StrJson = ""
         Next
 
         ' The totals block and the print text are written only if a payment field appeared.
         If Not String.IsNullOrEmpty(Pagam) Then
-            PippoStrTot = PippoStrTot & vbNewLine & "]," & vbNewLine
-            TxtFile.Text = TxtFile.Text & PippoStrTot
-            pincodetest = 0
-            PippoStrTot = ""
+            StrJson = StrJson & vbNewLine & "]," & vbNewLine
+            TxtFile.Text = TxtFile.Text & StrJson
+            DettaglioAperto = 0
+            StrJson = ""
 
             If Scontoabbuono.Length > 0 Then
                 Prezzo = Prezzo - Scontoabbuono
-                PippoStrTot = PippoStrTot & """scontoAbbuono"":""" & Replace(Scontoabbuono, ",", ".") & """," & vbNewLine
+                StrJson = StrJson & """scontoAbbuono"":""" & Replace(Scontoabbuono, ",", ".") & """," & vbNewLine
             End If
 
             If Payment.Length > 0 Then
-                PippoStrTot = PippoStrTot & """pagamentoElettronico"":""" & Replace(Payment, ",", ".") & """," & vbNewLine
+                StrJson = StrJson & """pagamentoElettronico"":""" & Replace(Payment, ",", ".") & """," & vbNewLine
                 ImportoPagato = Payment
                 ' This is the remainder left after the electronic payment. Cash covers it below.
                 ImportoPagatoN = Prezzo - Payment
-                VarScontoAbbuono = VarScontoAbbuono - Payment
+                Resto = Resto - Payment
             End If
 
             If PagD.Length <> 0 Then
-                PippoStrTot = PippoStrTot & """pagamentoTicket"":""" & Replace(PagD, ",", ".") & """," & vbNewLine
+                StrJson = StrJson & """pagamentoTicket"":""" & Replace(PagD, ",", ".") & """," & vbNewLine
                 ImportoPagato = ImportoPagato + PagD
                 ImportoPagatoN = Prezzo - ImportoPagato
-                VarScontoAbbuono = VarScontoAbbuono - PagD
+                Resto = Resto - PagD
             End If
 
 
             If NumeroTicket.Length <> 0 Then
-                PippoStrTot = PippoStrTot & """numeroTicket"":""" & NumeroTicket & """," & vbNewLine
+                StrJson = StrJson & """numeroTicket"":""" & NumeroTicket & """," & vbNewLine
             End If
 
             If PagI.Length > 0 Then
-                PippoStrTot = PippoStrTot & """nonRiscossoPrestazioni"":""" & Replace(PagI, ",", ".") & """," & vbNewLine
+                StrJson = StrJson & """nonRiscossoPrestazioni"":""" & Replace(PagI, ",", ".") & """," & vbNewLine
             End If
 
 
             If NonRiscossoCrea.Length > 0 Then
-                PippoStrTot = PippoStrTot & """nonRiscossoCredito"":""" & Replace(NonRiscossoCrea, ",", ".") & """," & vbNewLine
-                NonRiscossoPrest = NonRiscossoCrea
+                StrJson = StrJson & """nonRiscossoCredito"":""" & Replace(NonRiscossoCrea, ",", ".") & """," & vbNewLine
+                NonRiscosso = NonRiscossoCrea
             Else
-                NonRiscossoPrest = 0
+                NonRiscosso = 0
             End If
 
 
             If Payment.Length > 0 AndAlso Codicelotteria.Length > 0 Then
-                PippoStrTot = PippoStrTot & """codiceLotteria"":""" & Codicelotteria & """," & vbNewLine
-                WX = Codicelotteria
+                StrJson = StrJson & """codiceLotteria"":""" & Codicelotteria & """," & vbNewLine
+                Lotteria = Codicelotteria
             End If
 
             If Contante.Length > 0 Then
                 ' With no electronic or ticket amount, cash covers the whole total.
                 If ImportoPagatoN = 0 Then ImportoPagatoN = Prezzo
                 If Contante > 0 Then
-                    Resto = Contante
-                    PippoStrTot = PippoStrTot & """pagamentoContante"":""" & Replace(ImportoPagatoN, ",", ".") & """," & vbNewLine
-                    VarScontoAbbuono = VarScontoAbbuono - ImportoPagatoN
+                    ImportoContante = Contante
+                    StrJson = StrJson & """pagamentoContante"":""" & Replace(ImportoPagatoN, ",", ".") & """," & vbNewLine
+                    Resto = Resto - ImportoPagatoN
                 End If
             End If
 
-            PippoStrTot = PippoStrTot & "}"
-            ' Turns VarScontoAbbuono into the change due. With a total of 8.00, Contante 10.00 and
+            StrJson = StrJson & "}"
+            ' Turns Resto into the change due. With a total of 8.00, Contante 10.00 and
             ' no electronic payment, it goes to -8 at the cash step, then -8 + 10 + 0 = 2. A
             ' negative result is clamped to 0.
-            VarScontoAbbuono = VarScontoAbbuono + (Resto + ImportoPagato)
-            If VarScontoAbbuono < 0 Then VarScontoAbbuono = 0
+            Resto = Resto + (ImportoContante + ImportoPagato)
+            If Resto < 0 Then Resto = 0
 
             'Compilazione variabile globale per stampa
             StringToPrt = StringToPrt & vbNewLine
@@ -449,36 +425,34 @@ Partial Public Class FrmTellaVik
             StringToPrt = StringToPrt & "TOTALE COMPLESSIVO       " & Prezzo & vbNewLine
             StringToPrt = StringToPrt & "di cui IVA                Da-calcolare" & vbNewLine
             StringToPrt = StringToPrt & "Contante                 " & Pagam & vbNewLine
-            StringToPrt = StringToPrt & "Resto                    " & VarScontoAbbuono & vbNewLine
-            If WX.Length > 0 Then
-                StringToPrt = StringToPrt & WX & vbNewLine
+            StringToPrt = StringToPrt & "Resto                    " & Resto & vbNewLine
+            If Lotteria.Length > 0 Then
+                StringToPrt = StringToPrt & Lotteria & vbNewLine
             End If
         End If
 
-        TxtFile.Text = TxtFile.Text & PippoStrTot
+        TxtFile.Text = TxtFile.Text & StrJson
 
 
         'CARICO CONTESTUALMENTE SU TABELLA SCONTRINO
-        ScontrinoTableAdapter.UpdateScontrino(StrFile, Date.Now, Date.Now, TxtScontrino.Text, TxtFile.Text, OidID, idscontrino, NumeroScontrino)
-        ' Prezzo is passed as both subtotal and total. Resto holds the cash tendered and
-        ' VarScontoAbbuono the change.
-        TestaScontrinoTableAdapter.Insert("", idscontrino, NumeroScontrino, Prezzo, Prezzo, 0, Resto, VarScontoAbbuono, WX, Date.Now, NonRiscossoPrest, PrestStr, ImportoPagato)
+        ScontrinoTableAdapter.UpdateScontrino(StrFileName, Date.Now, Date.Now, TxtScontrino.Text, TxtFile.Text, OidID, idscontrino, NumeroScontrino)
+        ' Prezzo is passed as both subtotal and total. ImportoContante holds the cash tendered and
+        ' Resto the change.
+        TestaScontrinoTableAdapter.Insert("", idscontrino, NumeroScontrino, Prezzo, Prezzo, 0, ImportoContante, Resto, Lotteria, Date.Now, NonRiscosso, Messaggi, ImportoPagato)
 
     End Sub
 
     'VA A LEGGERE LA FIRST LINE PER VERIFICARE SE è UNA FATTURA o un TESTO
     Private Sub ReadFirstLine(ByVal StrFileName As String)
-        Dim StrFile As String = StrFileName
-        Dim PercorsoF = Percorso
 
         Dim StrRecord As String = ""
 
         'creo un filestream
-        Dim fsFileStream As New System.IO.FileStream(PercorsoF & StrFile, FileMode.Open)
+        Dim fsFileStream As New System.IO.FileStream(Percorso & StrFileName, FileMode.Open)
         Dim objReader As StreamReader
         objReader = New StreamReader(fsFileStream)
 
-        LblNomeFile.Text = StrFile
+        LblNomeFile.Text = StrFileName
         'prima lettura della riga
         StrRecord = objReader.ReadLine
 
@@ -537,10 +511,8 @@ Partial Public Class FrmTellaVik
 
     Private Sub LeggiTesto(ByVal StrFilename As String)
         Dim ActLineo As String = ""
-        Dim StrFile As String = StrFilename
-        Dim PercorsoF = Percorso
 
-        Dim fsFileStream As New System.IO.FileStream(PercorsoF & StrFile, FileMode.Open)
+        Dim fsFileStream As New System.IO.FileStream(Percorso & StrFilename, FileMode.Open)
 
         idscontrino = CInt(LblNumeratore.Text) + 1
         ConfiguraTableAdapter.UpdateNumeratore(idscontrino)
@@ -575,12 +547,10 @@ Partial Public Class FrmTellaVik
     End Sub
 
     Private Sub LeggiFattura(ByVal StrFileName As String)
-        Dim StrFile As String = StrFileName
-        Dim PercorsoF = Percorso
 
         Dim NewFileName = "Fatt_" & StrFileName
         ' RenameFile takes only a new name, so the file stays in Percorso with the "Fatt_" prefix.
         ' It throws if that name already exists.
-        My.Computer.FileSystem.RenameFile(PercorsoF & StrFile, NewFileName)
+        My.Computer.FileSystem.RenameFile(Percorso & StrFileName, NewFileName)
     End Sub
 End Class
