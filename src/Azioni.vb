@@ -17,18 +17,12 @@ Module Azioni
     Public J As Integer = 0
     Public IdStampante As Integer = 0
 
-    Public OpenGlovebox As Integer = 0
+    Public CassettoAperto As Integer = 0
 
 
     Public AggiornaGo As Integer = 0
 
     Public Function InviaDati(ByVal PostData As String, ByVal Operazione As String)
-        Dim Result As String = ""
-        Dim StatoApkPc As Integer = 0
-
-        Dim Problema As String = ""
-        Dim text As String = ""
-        Dim statusString As String = ""
         Dim dataString As String = ""
         Try
             Dim WReq As System.Net.WebRequest

@@ -7,7 +7,7 @@ Partial Public Class FrmTellaVik
     ''' UpdateNumero is not wrapped in a Try, so the confirmation box only appears after the counter
     ''' update has returned without throwing.
     ''' </summary>
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtuNumeratore.Click
+    Private Sub BtuNumeratore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtuNumeratore.Click
         ConfiguraTableAdapter.UpdateNumero(NumeratoreVal.Value)
         MsgBox("Aggiornamento avvenuto con successo", MsgBoxStyle.OkOnly, "Configurazioni")
     End Sub
@@ -19,7 +19,6 @@ Partial Public Class FrmTellaVik
 
     Private Sub BtuVediInvio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtuVediInvio.Click
         FrmVediInvii.Show()
-        Exit Sub
     End Sub
 
     Private Sub LstFile_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LstFile.SelectedIndexChanged
@@ -52,7 +51,7 @@ Partial Public Class FrmTellaVik
         ControllaFile()
     End Sub
 
-    Private Sub NotifyIcon1_MouseDoubleClick_1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick
+    Private Sub NotifyIcon1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick
         Show()
 
     End Sub
@@ -107,7 +106,6 @@ Partial Public Class FrmTellaVik
         PrtPreview.Document = PrtDocumento
         Conf_Stampa()
         PrtPreview.ShowDialog()
-        Exit Sub
     End Sub
 
     Private Sub Conf_StampaErrore()
@@ -151,7 +149,7 @@ Partial Public Class FrmTellaVik
             lunghezzasostituzioni1 = 32
         End If
 
-        Dim BtuFont As Font
+        Dim PrintFont As Font
 
         Dim StrDescrizione As String = ""
 
@@ -197,16 +195,16 @@ Partial Public Class FrmTellaVik
         '(1)-STAMPA DENOMINAZIONE
         Dim Str1_w As Single
 
-        BtuFont = New Font(Lettera, LetteraDimTitolo, FontStyle.Bold)
-        Str1_w = e.Graphics.MeasureString(Str1, BtuFont).Width
+        PrintFont = New Font(Lettera, LetteraDimTitolo, FontStyle.Bold)
+        Str1_w = e.Graphics.MeasureString(Str1, PrintFont).Width
         Dim StrPosizione_w As Integer
         ' This centers the text with PiedeLeft taken out of the free width. For example, width
         ' 300, text 120 and PiedeLeft 15 give (300-120-15)/2 = 82.5. Assigning to an Integer
         ' rounds that to 82.
         StrPosizione_w = ((e.PageSettings.PaperSize.Width - Str1_w - PiedeLeft) / 2)
-        e.Graphics.DrawString(Str1, BtuFont, Brushes.Black, StrPosizione_w, Spostamento_Y)
+        e.Graphics.DrawString(Str1, PrintFont, Brushes.Black, StrPosizione_w, Spostamento_Y)
         Dim StrH As Integer
-        ' Line height comes from the form's own font, not BtuFont, so line spacing does not follow
+        ' Line height comes from the form's own font, not PrintFont, so line spacing does not follow
         ' the print font size.
         StrH = Me.Font.GetHeight(e.Graphics)
         ' Spostamento_Y is an Integer, so each advance is rounded. For example, StrH 13 gives
@@ -215,9 +213,9 @@ Partial Public Class FrmTellaVik
         '(2)-STAMPA DESCRIZIONE
         Dim Str2_w As Single
 
-        Str2_w = e.Graphics.MeasureString(Str2, BtuFont).Width
+        Str2_w = e.Graphics.MeasureString(Str2, PrintFont).Width
         StrPosizione_w = ((e.PageSettings.PaperSize.Width - Str2_w - PiedeLeft) / 2)
-        e.Graphics.DrawString(Str2, BtuFont, Brushes.Black, StrPosizione_w, Spostamento_Y)
+        e.Graphics.DrawString(Str2, PrintFont, Brushes.Black, StrPosizione_w, Spostamento_Y)
         StrH = Me.Font.GetHeight(e.Graphics)
         Spostamento_Y = Spostamento_Y + StrH * Interlinea
 
@@ -226,74 +224,74 @@ Partial Public Class FrmTellaVik
 
         ' The address, place and VAT lines use the smaller LetteraDimDatitolo bold font. The first
         ' two lines keep the title size.
-        BtuFont = New Font(Lettera, LetteraDimDatitolo, FontStyle.Bold)
-        Str3_w = e.Graphics.MeasureString(Str3, BtuFont).Width
+        PrintFont = New Font(Lettera, LetteraDimDatitolo, FontStyle.Bold)
+        Str3_w = e.Graphics.MeasureString(Str3, PrintFont).Width
         StrPosizione_w = ((e.PageSettings.PaperSize.Width - Str3_w - PiedeLeft) / 2)
-        e.Graphics.DrawString(Str3, BtuFont, Brushes.Black, StrPosizione_w, Spostamento_Y)
+        e.Graphics.DrawString(Str3, PrintFont, Brushes.Black, StrPosizione_w, Spostamento_Y)
         StrH = Me.Font.GetHeight(e.Graphics)
         Spostamento_Y = Spostamento_Y + StrH * Interlinea
 
         '(4)-STAMPA LOCALITA
         Dim Str4_w As Single
 
-        BtuFont = New Font(Lettera, LetteraDimDatitolo, FontStyle.Bold)
-        Str4_w = e.Graphics.MeasureString(Str4, BtuFont).Width
+        PrintFont = New Font(Lettera, LetteraDimDatitolo, FontStyle.Bold)
+        Str4_w = e.Graphics.MeasureString(Str4, PrintFont).Width
         StrPosizione_w = ((e.PageSettings.PaperSize.Width - Str4_w - PiedeLeft) / 2)
-        e.Graphics.DrawString(Str4, BtuFont, Brushes.Black, StrPosizione_w, Spostamento_Y)
+        e.Graphics.DrawString(Str4, PrintFont, Brushes.Black, StrPosizione_w, Spostamento_Y)
         StrH = Me.Font.GetHeight(e.Graphics)
         Spostamento_Y = Spostamento_Y + StrH * Interlinea
 
         '(5)-STAMPA PARTITA IVA
         Dim Str5_w As Single
 
-        BtuFont = New Font(Lettera, LetteraDimDatitolo, FontStyle.Bold)
-        Str5_w = e.Graphics.MeasureString(Str5, BtuFont).Width
+        PrintFont = New Font(Lettera, LetteraDimDatitolo, FontStyle.Bold)
+        Str5_w = e.Graphics.MeasureString(Str5, PrintFont).Width
         StrPosizione_w = ((e.PageSettings.PaperSize.Width - Str5_w - PiedeLeft) / 2)
-        e.Graphics.DrawString(Str5, BtuFont, Brushes.Black, StrPosizione_w, Spostamento_Y)
+        e.Graphics.DrawString(Str5, PrintFont, Brushes.Black, StrPosizione_w, Spostamento_Y)
         StrH = Me.Font.GetHeight(e.Graphics)
         ' The extra 20 units leave a gap between the shop data and the summary heading.
         Spostamento_Y = Spostamento_Y + 20 + StrH * Interlinea
 
         '(6)-STAMPA SCONTRINO DI CASSA
         Dim Str6_w As Single
-        ' This keeps the BtuFont created for the VAT line.
-        Str6_w = e.Graphics.MeasureString(Str6, BtuFont).Width
+        ' This keeps the PrintFont created for the VAT line.
+        Str6_w = e.Graphics.MeasureString(Str6, PrintFont).Width
         StrPosizione_w = ((e.PageSettings.PaperSize.Width - Str6_w - PiedeLeft) / 2)
 
-        e.Graphics.DrawString(Str6, BtuFont, Brushes.Black, StrPosizione_w, Spostamento_Y)
+        e.Graphics.DrawString(Str6, PrintFont, Brushes.Black, StrPosizione_w, Spostamento_Y)
         StrH = Me.Font.GetHeight(e.Graphics)
         Spostamento_Y = Spostamento_Y + StrH * Interlinea
 
         '(7)-La stampa non valida ai fini fiscali
         Dim Str7_w As Single
-        Str7_w = e.Graphics.MeasureString(Str7, BtuFont).Width
+        Str7_w = e.Graphics.MeasureString(Str7, PrintFont).Width
         StrPosizione_w = ((e.PageSettings.PaperSize.Width - Str7_w - PiedeLeft) / 2)
-        e.Graphics.DrawString(Str7, BtuFont, Brushes.Black, StrPosizione_w, Spostamento_Y)
+        e.Graphics.DrawString(Str7, PrintFont, Brushes.Black, StrPosizione_w, Spostamento_Y)
         StrH = Me.Font.GetHeight(e.Graphics)
         Spostamento_Y = Spostamento_Y + 20 + StrH * Interlinea
 
 
         '-STAMPA DESCRIZIONE CAUSALE
 
-        BtuFont = New Font(Lettera, LetteraDimApie, FontStyle.Regular)
+        PrintFont = New Font(Lettera, LetteraDimApie, FontStyle.Regular)
         ' Labels are left-aligned at PiedeLeft. Amounts are right-aligned at paper width minus
         ' text width minus PiedeRight.
-        e.Graphics.DrawString("DESCRIZIONE", BtuFont, Brushes.Black, PiedeLeft, Spostamento_Y)
+        e.Graphics.DrawString("DESCRIZIONE", PrintFont, Brushes.Black, PiedeLeft, Spostamento_Y)
         Dim Cont1 As Integer
 
         'CALCOLO DELL'IMPONIBILE
         Dim Str11_w As Single
         Dim PosizionePrezzo As Integer
 
-        Str11_w = e.Graphics.MeasureString("PREZZO(€)", BtuFont).Width
+        Str11_w = e.Graphics.MeasureString("PREZZO(€)", PrintFont).Width
         ' For example, width 300, text 60 and PiedeRight 15 place the price header at x = 225. On
         ' the 58 roll PiedeRight is 40, which moves amounts further from the edge.
         PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeRight))
-        e.Graphics.DrawString("PREZZO(€)", BtuFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
+        e.Graphics.DrawString("PREZZO(€)", PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
         Dim Posizione_Guida As Integer = PosizionePrezzo
 
         Dim PosizionePrezzoIva As Integer = PosizionePrezzo
-        Str11_w = e.Graphics.MeasureString("IVA", BtuFont).Width
+        Str11_w = e.Graphics.MeasureString("IVA", PrintFont).Width
         PosizionePrezzo = ((PosizionePrezzoIva) - Str11_w - MarginRight)
         Dim PosizioneGuidaIva As Integer = PosizionePrezzo
         '----------------------------  PREPARA TABELLE DI STAMPA-----------------------------
@@ -308,14 +306,14 @@ Partial Public Class FrmTellaVik
 
         StrH = Me.Font.GetHeight(e.Graphics)
         Spostamento_Y = Spostamento_Y + 10 + StrH * Interlinea
-        BtuFont = New Font(Lettera, LetteraDimApieLEGGERO, FontStyle.Regular)
+        PrintFont = New Font(Lettera, LetteraDimApieLEGGERO, FontStyle.Regular)
 
         ' Grid columns used: 1 description, 5 unit price, 6 line amount, 7 quantity.
         For Cont1 = 0 To DbGridRigheScontrino.Rows.Count - 1
             StrDescrizione = Mid(CStr(DbGridRigheScontrino.Rows(Cont1).Cells(1).Value), 1, lunghezzadescrizione)
             ' FormatNumber gives two decimals with the current culture's separators.
-            StrPrezzo = CStr(FormatNumber(DbGridRigheScontrino.Rows(Cont1).Cells(6).Value, 2)).ToString
-            StrPrezzo1 = CStr(FormatNumber(DbGridRigheScontrino.Rows(Cont1).Cells(5).Value, 2)).ToString
+            StrPrezzo = FormatNumber(DbGridRigheScontrino.Rows(Cont1).Cells(6).Value, 2)
+            StrPrezzo1 = FormatNumber(DbGridRigheScontrino.Rows(Cont1).Cells(5).Value, 2)
             ' No_Quanti is a String. The comparisons below convert it to a number.
             Dim No_Quanti As String = DbGridRigheScontrino.Rows(Cont1).Cells(7).Value.ToString
             ' For a quantity of 3 at 2,00 each, this prints "3 x 2,00" on its own line. The
@@ -323,17 +321,17 @@ Partial Public Class FrmTellaVik
             ' price branch below active.
             If No_Quanti > 1 Then
                 ' la quantità è maggiorre a 1 stampo solo una riga relativa al singolo prezzo
-                e.Graphics.DrawString(No_Quanti & " x " & StrPrezzo1, BtuFont, Brushes.Black, PiedeLeft, Spostamento_Y)
+                e.Graphics.DrawString(No_Quanti & " x " & StrPrezzo1, PrintFont, Brushes.Black, PiedeLeft, Spostamento_Y)
                 Spostamento_Y = Spostamento_Y + StrH * Interlinea
                 No_Quanti = 1
             End If
-            e.Graphics.DrawString(StrDescrizione, BtuFont, Brushes.Black, PiedeLeft, Spostamento_Y)
+            e.Graphics.DrawString(StrDescrizione, PrintFont, Brushes.Black, PiedeLeft, Spostamento_Y)
 
             ' A quantity of 0 or less prints the description with no amount.
             If No_Quanti > 0 Then
-                Str11_w = e.Graphics.MeasureString(StrPrezzo, BtuFont).Width
+                Str11_w = e.Graphics.MeasureString(StrPrezzo, PrintFont).Width
                 PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeRight))
-                e.Graphics.DrawString(StrPrezzo, BtuFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
+                e.Graphics.DrawString(StrPrezzo, PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
                 PosizionePrezzo = PosizioneGuidaIva
             End If
 
@@ -341,24 +339,24 @@ Partial Public Class FrmTellaVik
         Next
         ' ' -------------------------FINE STAMPA RIGHE------------------------------
 
-        StrImponibile = FormatNumber(DbGridTestaScontrino.Rows(0).Cells(5).Value, 2).ToString
+        StrImponibile = FormatNumber(DbGridTestaScontrino.Rows(0).Cells(5).Value, 2)
         ' Row 0 of the header grid must exist. Columns: 5 total, 6 causale, 7 cash, 8 change, 11
         ' not collected, 13 electronic.
-        StrCausale = FormatNumber(DbGridTestaScontrino.Rows(0).Cells(6).Value, 2).ToString
-        StrContanti = FormatNumber(DbGridTestaScontrino.Rows(0).Cells(7).Value, 2).ToString
-        StrResto = FormatNumber(DbGridTestaScontrino.Rows(0).Cells(8).Value, 2).ToString
-        NonRiscosso = FormatNumber(DbGridTestaScontrino.Rows(0).Cells(11).Value, 2).ToString
-        StrElettronico = FormatNumber(DbGridTestaScontrino.Rows(0).Cells(13).Value, 2).ToString
+        StrCausale = FormatNumber(DbGridTestaScontrino.Rows(0).Cells(6).Value, 2)
+        StrContanti = FormatNumber(DbGridTestaScontrino.Rows(0).Cells(7).Value, 2)
+        StrResto = FormatNumber(DbGridTestaScontrino.Rows(0).Cells(8).Value, 2)
+        NonRiscosso = FormatNumber(DbGridTestaScontrino.Rows(0).Cells(11).Value, 2)
+        StrElettronico = FormatNumber(DbGridTestaScontrino.Rows(0).Cells(13).Value, 2)
         Spostamento_Y = Spostamento_Y + 5 + StrH * Interlinea
 
         ' --------------------STAMPA  TOTALE SCONTRINO-------------------------
 
-        BtuFont = New Font(Lettera, LetteraDimApie, FontStyle.Bold)
-        e.Graphics.DrawString("TOTALE COMPLESSIVO", BtuFont, Brushes.Black, PiedeLeft, Spostamento_Y)
+        PrintFont = New Font(Lettera, LetteraDimApie, FontStyle.Bold)
+        e.Graphics.DrawString("TOTALE COMPLESSIVO", PrintFont, Brushes.Black, PiedeLeft, Spostamento_Y)
 
-        Str11_w = e.Graphics.MeasureString(StrImponibile, BtuFont).Width
+        Str11_w = e.Graphics.MeasureString(StrImponibile, PrintFont).Width
         PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeRight))
-        e.Graphics.DrawString(StrImponibile, BtuFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
+        e.Graphics.DrawString(StrImponibile, PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
 
         ' --------------------FINE STAMPA  TOTALE SCONTRINO---------------------
         StrH = Me.Font.GetHeight(e.Graphics)
@@ -368,10 +366,10 @@ Partial Public Class FrmTellaVik
 
         'Modalita Contante
         If StrContanti.Length > 0 Then
-            e.Graphics.DrawString("Pagamento Contante", BtuFont, Brushes.Black, PiedeLeft, Spostamento_Y)
-            Str11_w = e.Graphics.MeasureString(StrContanti, BtuFont).Width
+            e.Graphics.DrawString("Pagamento Contante", PrintFont, Brushes.Black, PiedeLeft, Spostamento_Y)
+            Str11_w = e.Graphics.MeasureString(StrContanti, PrintFont).Width
             PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeRight))
-            e.Graphics.DrawString(StrContanti, BtuFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
+            e.Graphics.DrawString(StrContanti, PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
 
             StrH = Me.Font.GetHeight(e.Graphics)
             Spostamento_Y = Spostamento_Y + StrH * Interlinea
@@ -379,10 +377,10 @@ Partial Public Class FrmTellaVik
 
         'Pagamento Elettronico
         If StrElettronico.Length > 0 Then
-            e.Graphics.DrawString("Pagamento Elettronico", BtuFont, Brushes.Black, PiedeLeft, Spostamento_Y)
-            Str11_w = e.Graphics.MeasureString(StrElettronico, BtuFont).Width
+            e.Graphics.DrawString("Pagamento Elettronico", PrintFont, Brushes.Black, PiedeLeft, Spostamento_Y)
+            Str11_w = e.Graphics.MeasureString(StrElettronico, PrintFont).Width
             PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeRight))
-            e.Graphics.DrawString(StrElettronico, BtuFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
+            e.Graphics.DrawString(StrElettronico, PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
 
             StrH = Me.Font.GetHeight(e.Graphics)
             Spostamento_Y = Spostamento_Y + StrH * Interlinea
@@ -390,10 +388,10 @@ Partial Public Class FrmTellaVik
 
         'Stampa il Resto
         If StrResto.Length > 0 Then
-            e.Graphics.DrawString("Resto", BtuFont, Brushes.Black, PiedeLeft, Spostamento_Y)
-            Str11_w = e.Graphics.MeasureString(StrResto, BtuFont).Width
+            e.Graphics.DrawString("Resto", PrintFont, Brushes.Black, PiedeLeft, Spostamento_Y)
+            Str11_w = e.Graphics.MeasureString(StrResto, PrintFont).Width
             PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeRight))
-            e.Graphics.DrawString(StrResto, BtuFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
+            e.Graphics.DrawString(StrResto, PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
 
             StrH = Me.Font.GetHeight(e.Graphics)
             Spostamento_Y = Spostamento_Y + StrH * Interlinea
@@ -402,10 +400,10 @@ Partial Public Class FrmTellaVik
         If NonRiscosso.Length > 0 Then
             ' Unlike the other payment lines, this block does not advance Spostamento_Y. The gap
             ' added after the payment section moves the next text below it.
-            e.Graphics.DrawString("NonRiscosso", BtuFont, Brushes.Black, PiedeLeft, Spostamento_Y)
-            Str11_w = e.Graphics.MeasureString(NonRiscosso, BtuFont).Width
+            e.Graphics.DrawString("NonRiscosso", PrintFont, Brushes.Black, PiedeLeft, Spostamento_Y)
+            Str11_w = e.Graphics.MeasureString(NonRiscosso, PrintFont).Width
             PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeRight))
-            e.Graphics.DrawString(NonRiscosso, BtuFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
+            e.Graphics.DrawString(NonRiscosso, PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
             StrH = Me.Font.GetHeight(e.Graphics)
         End If
 
@@ -423,12 +421,12 @@ Partial Public Class FrmTellaVik
         StrCodiceFiscale = DbGridTestaScontrino.Rows(0).Cells(3).Value.ToString
         CodiceBarre = DbGridTestaScontrino.Rows(0).Cells(10).Value.ToString
         Indirizzo = DbGridTestaScontrino.Rows(0).Cells(12).Value.ToString
-        BtuFont = New Font(Lettera, LetteraDimDatitolo, FontStyle.Regular)
+        PrintFont = New Font(Lettera, LetteraDimDatitolo, FontStyle.Regular)
         StrH = Me.Font.GetHeight(e.Graphics)
 
         ' The lottery line is printed only when the code is not empty.
         If CodiceLotteria.Length > 0 Then
-            e.Graphics.DrawString("Codice Lotteria : " & CodiceLotteria, BtuFont, Brushes.Black, PiedeLeft, Spostamento_Y)
+            e.Graphics.DrawString("Codice Lotteria : " & CodiceLotteria, PrintFont, Brushes.Black, PiedeLeft, Spostamento_Y)
             Spostamento_Y = Spostamento_Y + 5 + StrH * Interlinea
         End If
 
@@ -436,26 +434,26 @@ Partial Public Class FrmTellaVik
         ' after the If block.
         If Agenzia.Length > 0 Then
             Dim StrRge As String = "registrato all'agenzia"
-            Str11_w = e.Graphics.MeasureString(StrRge, BtuFont).Width
+            Str11_w = e.Graphics.MeasureString(StrRge, PrintFont).Width
             PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeLeft) / 2)
-            e.Graphics.DrawString(StrRge, BtuFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
+            e.Graphics.DrawString(StrRge, PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
             Spostamento_Y = Spostamento_Y + StrH * Interlinea
 
             StrRge = "delle entrate il"
-            Str11_w = e.Graphics.MeasureString(StrRge, BtuFont).Width
+            Str11_w = e.Graphics.MeasureString(StrRge, PrintFont).Width
             PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeLeft) / 2)
-            e.Graphics.DrawString(StrRge, BtuFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
+            e.Graphics.DrawString(StrRge, PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
             Spostamento_Y = Spostamento_Y + StrH * Interlinea
 
             StrRge = "documento commerciale"
-            Str11_w = e.Graphics.MeasureString(StrRge, BtuFont).Width
+            Str11_w = e.Graphics.MeasureString(StrRge, PrintFont).Width
             PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeLeft) / 2)
-            e.Graphics.DrawString(StrRge, BtuFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
+            e.Graphics.DrawString(StrRge, PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
             Spostamento_Y = Spostamento_Y + StrH * Interlinea
 
-            Str11_w = e.Graphics.MeasureString(Agenzia, BtuFont).Width
+            Str11_w = e.Graphics.MeasureString(Agenzia, PrintFont).Width
             PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeLeft) / 2)
-            e.Graphics.DrawString(Agenzia, BtuFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
+            e.Graphics.DrawString(Agenzia, PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
 
 
         End If
@@ -463,9 +461,9 @@ Partial Public Class FrmTellaVik
 
         ' The barcode value is printed as plain text in the current font, and it is drawn even
         ' when empty.
-        Str11_w = e.Graphics.MeasureString(CodiceBarre, BtuFont).Width
+        Str11_w = e.Graphics.MeasureString(CodiceBarre, PrintFont).Width
         PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeLeft) / 2)
-        e.Graphics.DrawString(CodiceBarre, BtuFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
+        e.Graphics.DrawString(CodiceBarre, PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
         Spostamento_Y = Spostamento_Y + 5 + StrH * Interlinea
 
         ' Addresses of two characters or fewer are skipped.
@@ -481,43 +479,43 @@ Partial Public Class FrmTellaVik
             Indirizzo = Replace(Indirizzo, "@", vbCrLf)
             ' DrawString breaks lines at the CRLF pairs, so the whole address is drawn in a single
             ' call.
-            e.Graphics.DrawString(Indirizzo, BtuFont, Brushes.Black, PiedeLeft, Spostamento_Y)
+            e.Graphics.DrawString(Indirizzo, PrintFont, Brushes.Black, PiedeLeft, Spostamento_Y)
 
             For Cont1 = 0 To mc.Count - 1
                 Spostamento_Y = Spostamento_Y + StrH * Interlinea
             Next
         End If
         Spostamento_Y = Spostamento_Y + 5 + StrH * Interlinea
-        BtuFont = New Font(Lettera, LetteraDimApieLEGGERO, FontStyle.Regular)
+        PrintFont = New Font(Lettera, LetteraDimApieLEGGERO, FontStyle.Regular)
         ' StrH is again taken from the form's font, so the smaller font does not tighten the
         ' spacing.
         StrH = Me.Font.GetHeight(e.Graphics)
         Dim Riga1 As String = "a richiesta l'invio copia"
         Dim Riga2 As String = "dall'Agenzia Entrate"
-        Str11_w = e.Graphics.MeasureString(Riga1, BtuFont).Width
+        Str11_w = e.Graphics.MeasureString(Riga1, PrintFont).Width
         PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeLeft) / 2)
-        e.Graphics.DrawString(Riga1, BtuFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
+        e.Graphics.DrawString(Riga1, PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
         Spostamento_Y = Spostamento_Y + StrH * Interlinea
-        Str11_w = e.Graphics.MeasureString(Riga2, BtuFont).Width
+        Str11_w = e.Graphics.MeasureString(Riga2, PrintFont).Width
         PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeLeft) / 2)
-        e.Graphics.DrawString(Riga2, BtuFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
+        e.Graphics.DrawString(Riga2, PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
         Spostamento_Y = Spostamento_Y + 5 + StrH * Interlinea
 
-        BtuFont = New Font(Lettera, LetteraDimDatitolo, FontStyle.Regular)
+        PrintFont = New Font(Lettera, LetteraDimDatitolo, FontStyle.Regular)
         StrH = Me.Font.GetHeight(e.Graphics)
         ' The two courtesy lines are centered like the header, using the label text as it
         ' currently stands on the form.
-        Str11_w = e.Graphics.MeasureString(LblCortesia.Text, BtuFont).Width
+        Str11_w = e.Graphics.MeasureString(LblCortesia.Text, PrintFont).Width
         PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeLeft) / 2)
-        e.Graphics.DrawString(LblCortesia.Text, BtuFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
+        e.Graphics.DrawString(LblCortesia.Text, PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
         Spostamento_Y = Spostamento_Y + StrH * Interlinea
-        Str11_w = e.Graphics.MeasureString(LblCortesia1.Text, BtuFont).Width
+        Str11_w = e.Graphics.MeasureString(LblCortesia1.Text, PrintFont).Width
         PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeLeft) / 2)
-        e.Graphics.DrawString(LblCortesia1.Text, BtuFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
+        e.Graphics.DrawString(LblCortesia1.Text, PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
         '-------------------- FINE STAMPA QUALE COREDO---------------------------
 
 
-        OpenGlovebox = 0
+        CassettoAperto = 0
 
     End Sub
 

@@ -213,33 +213,33 @@ a:                  i = i + 1
             Directory.CreateDirectory(Percorso)
             MessageBox.Show("Creata cartella di default", "Gestione Configurazione", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ServerArmato = 0
-            FrnConfigura.Show()
+            FrmConfigura.Show()
             Exit Sub
         End If
         If PI.Length = 0 Then
             MessageBox.Show("Azienda non configurata, P.I/C.F non presente", "Gestione Configurazione", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ServerArmato = 0
-            FrnConfigura.Show()
+            FrmConfigura.Show()
             Exit Sub
         End If
 
         If ApiKey.Length = 0 Then
             MessageBox.Show("Chiavi accesso incomplete (ApiKey)", "Gestione Configurazione", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ServerArmato = 0
-            FrnConfigura.Show()
+            FrmConfigura.Show()
             Exit Sub
         End If
 
         If Password.Length = 0 Then
             MessageBox.Show("Chiavi accesso incomplete (Password)", "Gestione Configurazione", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ServerArmato = 0
-            FrnConfigura.Show()
+            FrmConfigura.Show()
             Exit Sub
         End If
         If services.Length = 0 Then
             MessageBox.Show("Servizio AdE non configurato (Services)", "Gestione Configurazione", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ServerArmato = 0
-            FrnConfigura.Show()
+            FrmConfigura.Show()
             Exit Sub
         End If
     End Sub
@@ -252,7 +252,7 @@ a:                  i = i + 1
 
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmTellaVik_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.RigheScontrinoTableAdapter.Fill(Me.TellavikdbDataSet.RigheScontrino)
         Me.TestaScontrinoTableAdapter.Fill(Me.TellavikdbDataSet.TestaScontrino)
         Me.CodiciIvaTableAdapter.Fill(Me.TellavikdbDataSet.CodiciIva)
@@ -272,7 +272,7 @@ a:                  i = i + 1
         AttivaServer(ServerArmato)
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles BtuTuttiFile.Click
+    Private Sub BtuTuttiFile_Click(sender As Object, e As EventArgs) Handles BtuTuttiFile.Click
         ControllaFile()
     End Sub
 
@@ -369,14 +369,14 @@ a:                  i = i + 1
     End Sub
 
     Private Sub BtuSetUp_Click(sender As Object, e As EventArgs) Handles BtuSetUp.Click
-        FrnConfigura.Show()
+        FrmConfigura.Show()
     End Sub
 
     Private Sub LstFile_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles LstFile.MouseDoubleClick
         VerificaFile()
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles BtuInviaFile.Click
+    Private Sub BtuInviaFile_Click(sender As Object, e As EventArgs) Handles BtuInviaFile.Click
         If TxtFile.Text.Length > 0 Then
             TxtRisposta.Text = Azioni.InviaDati(TxtFile.Text, "smartsale")
             leggirisposta(TxtRisposta.Text, "smartsale")
@@ -431,16 +431,12 @@ a:                  i = i + 1
     End Sub
 
     Private Sub leggirisposta(risposta As String, operazione As String)
-        Dim json As String
-        json = risposta
         Dim JSO As JObject
         Dim errorMessage As String
-        Dim errorCode, data, Progressivo, totale, Dicitura1, DataOraServer, DataScadenza, DocumentiXml, VersioneCanale, contratto, denominazione, idFiscale, indirizzo As String
-        Dim Numeratore, DataCreaZip As String
+        Dim errorCode, data, Progressivo, totale, DataOraServer, DataScadenza, DocumentiXml, VersioneCanale, contratto, denominazione, idFiscale, indirizzo As String
         Dim Numero As Integer
         errorMessage = ""
         errorCode = ""
-        Dicitura1 = ""
         data = ""
         totale = ""
         Progressivo = ""
@@ -452,12 +448,10 @@ a:                  i = i + 1
         denominazione = ""
         idFiscale = ""
         indirizzo = ""
-        DataCreaZip = ""
         Numero = 0
-        Numeratore = ""
         Numero = LblNumeratore.Text
         Try
-            JSO = JObject.Parse(json)
+            JSO = JObject.Parse(risposta)
             GrpBoxInfo.Visible = False
             GrpInfo.Visible = False
             PnlResponse.Visible = False

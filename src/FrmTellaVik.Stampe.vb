@@ -7,15 +7,9 @@ Partial Public Class FrmTellaVik
     Inherits System.Windows.Forms.Form
 
     Private Sub PrtErrore_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrtErrore.PrintPage
-        Dim Rigazero As Integer
         Dim Rigainizio As Integer
         Dim LeftMargin As Integer
         Dim rigaFineIntestazione As Integer
-        Dim rigaDenominazione As Integer
-        Dim rigaVia As Integer
-        Dim rigaCapLocalita As Integer
-        Dim rigapartitaiva As Integer
-        Dim rigaTipoScontrino As Integer
         Dim Rigataperprova As Integer
         Dim rigastampapreconto As Integer
         Dim Intestazione As String
@@ -27,11 +21,8 @@ Partial Public Class FrmTellaVik
         Dim PrintFont As Drawing.Font
         Dim Font As String = "Courier Narrow"
         Dim FontSizerow0 As Integer
-        Dim FontSizeIntestazione As Integer
         Dim FontSizeDenominazione As Integer
         Dim FontSizeVia As Integer
-        Dim FontSizePartitaIva As Integer
-        Dim FontSizeTipoScontrino As Integer
         Dim FontSizerigaStampaPreconto As Integer
         ' Y of the first line. Each drawn line moves it down.
         Dim righestra As Integer = 5
@@ -151,7 +142,7 @@ Partial Public Class FrmTellaVik
         ' start new lines.
         e.Graphics.DrawString(StringToPrt, PrintFont, Brushes.Black, LeftMargin, righestra, New System.Drawing.StringFormat())
         ' Raised only after everything on the page has been drawn.
-        OpenGlovebox = 1
+        CassettoAperto = 1
 
 
     End Sub
@@ -165,7 +156,7 @@ Partial Public Class FrmTellaVik
         Dim PrintFont As Drawing.Font = New Drawing.Font(Font, 9, FontStyle.Regular)
         e.Graphics.DrawString("a", PrintFont, Drawing.Brushes.Black, 0, 0, New System.Drawing.StringFormat())
 
-        OpenGlovebox = 1
+        CassettoAperto = 1
     End Sub
 
 
@@ -173,15 +164,9 @@ Partial Public Class FrmTellaVik
     Private Sub PrtRicevuta_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrtRicevuta.PrintPage
 
 
-        Dim Rigazero As Integer
         Dim Rigainizio As Integer
         Dim LeftMargin As Integer
         Dim rigaFineIntestazione As Integer
-        Dim rigaDenominazione As Integer
-        Dim rigaVia As Integer
-        Dim rigaCapLocalita As Integer
-        Dim rigapartitaiva As Integer
-        Dim rigaTipoScontrino As Integer
         Dim Rigataperprova As Integer
         Dim rigastampapreconto As Integer
         Dim Intestazione As String
@@ -364,7 +349,7 @@ Partial Public Class FrmTellaVik
         e.Graphics.DrawString(LblCortesia1.Text, PrintFont, Drawing.Brushes.Black, Xcentrato, righestra, New System.Drawing.StringFormat())
 
         ' Raised only after the courtesy lines, the last thing drawn on this page.
-        OpenGlovebox = 1
+        CassettoAperto = 1
     End Sub
     Private Sub PrtPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrtPreview.Load
 

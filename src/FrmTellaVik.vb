@@ -28,7 +28,7 @@ Partial Public Class FrmTellaVik
 
     ''' <summary>
     ''' Mono raises Load again each time the window handle is recreated, as a change of
-    ''' ShowInTaskbar does (AttivaServer, BtuChiudi); .NET raises it once. Form1_Load runs once.
+    ''' ShowInTaskbar does (AttivaServer, BtuChiudi); .NET raises it once. FrmTellaVik_Load runs once.
     ''' </summary>
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
         If Caricato Then Exit Sub

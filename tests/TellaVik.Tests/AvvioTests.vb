@@ -4,7 +4,7 @@ Public Class AvvioTests
     <Fact>
     Public Sub PrimoAvvioCreaLaConfigurazioneEApreLeImpostazioni()
         Avvia()
-        Attendi(Function() My.MyProject.Forms.FrnConfigura.Visible)
+        Attendi(Function() My.MyProject.Forms.FrmConfigura.Visible)
         Dim riga = Esegui("SELECT numero, Numeratore, tempo, Colonne, Caratteri FROM configura").Single()
         Assert.Equal({1L, 1L, 5L, 80L, "46"}, riga)
         Assert.Equal({"Creata cartella di default"}, Messaggi)

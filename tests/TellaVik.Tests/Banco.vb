@@ -49,7 +49,7 @@ Public MustInherit Class Banco
     ''' <summary>Closes the program's forms, as quitting it does; the next Avvia starts it anew.</summary>
     Protected Shared Sub ChiudiForme()
         My.MyProject.Forms.FrmVediInvii = Nothing
-        My.MyProject.Forms.FrnConfigura = Nothing
+        My.MyProject.Forms.FrmConfigura = Nothing
         My.MyProject.Forms.FrmTellaVik = Nothing
     End Sub
 
@@ -90,7 +90,7 @@ Public MustInherit Class Banco
         Assert.True(condizione(), "tempo scaduto")
     End Sub
 
-    ''' <summary>The configured settings row, written as FrmTellaVik and FrnConfigura write it.</summary>
+    ''' <summary>The configured settings row, written as FrmTellaVik and FrmConfigura write it.</summary>
     Protected Sub Configura(Optional ByVal servizi As String = Servizio, Optional ByVal chiave As String = Password, Optional ByVal colonne As Integer = 80)
         Dim configura As New configuraTableAdapter()
         configura.InsertConfigura(5)

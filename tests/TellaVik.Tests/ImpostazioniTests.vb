@@ -4,7 +4,7 @@ Public Class ImpostazioniTests
     <Fact>
     Public Sub ImpostazioniSalvateTornanoAlRiavvio()
         Avvia()
-        Dim impostazioni As FrnConfigura = My.MyProject.Forms.FrnConfigura
+        Dim impostazioni As FrmConfigura = My.MyProject.Forms.FrmConfigura
         Attendi(Function() impostazioni.Visible)
         Assert.Equal("PDF", impostazioni.CmbSysPrint.Text)
         Assert.Contains("PDF", impostazioni.CmbSysPrint.Items.Cast(Of String)())
@@ -32,7 +32,7 @@ Public Class ImpostazioniTests
                      {principale.LblDenominazione.Text, principale.LblPartitaIva.Text, principale.LblApiKey.Text, principale.LblServices.Text,
                       principale.LblPercorso.Text, principale.LblPrefisso.Text, principale.LblColonne.Text})
         Assert.Equal(1, Azioni.ServerArmato)
-        impostazioni = My.MyProject.Forms.FrnConfigura
+        impostazioni = My.MyProject.Forms.FrmConfigura
         impostazioni.Show()
         impostazioni.TxtColonne.Text = "80"
         Assert.True(impostazioni.RdbColonne80.Checked)
@@ -45,7 +45,7 @@ Public Class ImpostazioniTests
         Clicca(principale.BtuRearmServer)
         Esegui("UPDATE configura SET Colonne = NULL")
         Clicca(principale.BtuSetUp)
-        Dim impostazioni As FrnConfigura = My.MyProject.Forms.FrnConfigura
+        Dim impostazioni As FrmConfigura = My.MyProject.Forms.FrmConfigura
         impostazioni.TabControl1.SelectedIndex = 1
         impostazioni.TxtServices.Text = ""
         impostazioni.TabControl1.SelectedIndex = 2
@@ -61,7 +61,7 @@ Public Class ImpostazioniTests
         Esegui("UPDATE configura SET apiKey = ''")
         Avvia()
         Assert.Contains("Chiavi accesso incomplete (ApiKey)", Messaggi)
-        Assert.True(My.MyProject.Forms.FrnConfigura.Visible)
+        Assert.True(My.MyProject.Forms.FrmConfigura.Visible)
         Assert.Equal(0, Azioni.ServerArmato)
     End Sub
 

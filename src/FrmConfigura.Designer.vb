@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class FrnConfigura
+Partial Class FrmConfigura
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -720,7 +720,7 @@ Partial Class FrnConfigura
         Me.TableAdapterManager.TestaScontrinoTableAdapter = Nothing
         Me.TableAdapterManager.UpdateOrder = TellaVik.tellavikdbDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
-        'FrnConfigura
+        'FrmConfigura
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -729,7 +729,7 @@ Partial Class FrnConfigura
         Me.Controls.Add(Me.BtuChiudi)
         Me.Controls.Add(Me.BtuSalva)
         Me.Controls.Add(Me.TabControl1)
-        Me.Name = "FrnConfigura"
+        Me.Name = "FrmConfigura"
         Me.Text = "Configurazioni"
         Me.TabControl1.ResumeLayout(False)
         Me.TbpAzienda.ResumeLayout(False)

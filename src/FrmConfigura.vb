@@ -1,6 +1,6 @@
 Imports System.Drawing.Printing
 
-Public Class FrnConfigura
+Public Class FrmConfigura
 
     Private Riavvia As Integer = 0
     Private Sub BtuPercorso_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtuPercorso.Click
