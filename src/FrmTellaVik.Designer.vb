@@ -63,7 +63,7 @@ Partial Class FrmTellaVik
         Me.LblDataOraServer = New System.Windows.Forms.Label()
         Me.Label16 = New System.Windows.Forms.Label()
         Me.Label17 = New System.Windows.Forms.Label()
-        Me.TxtCodeiceIva = New System.Windows.Forms.TextBox()
+        Me.TxtCodiceIva = New System.Windows.Forms.TextBox()
         Me.CodiciIvaBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.GrpBox = New System.Windows.Forms.GroupBox()
         Me.BtuVediInvio = New System.Windows.Forms.Button()
@@ -658,13 +658,13 @@ Partial Class FrmTellaVik
         Me.Label17.TabIndex = 0
         Me.Label17.Text = "DataOraServer"
         '
-        'TxtCodeiceIva
+        'TxtCodiceIva
         '
-        Me.TxtCodeiceIva.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CodiciIvaBindingSource, "Iva", True))
-        Me.TxtCodeiceIva.Location = New System.Drawing.Point(88, 71)
-        Me.TxtCodeiceIva.Name = "TxtCodeiceIva"
-        Me.TxtCodeiceIva.Size = New System.Drawing.Size(68, 20)
-        Me.TxtCodeiceIva.TabIndex = 38
+        Me.TxtCodiceIva.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CodiciIvaBindingSource, "Iva", True))
+        Me.TxtCodiceIva.Location = New System.Drawing.Point(88, 71)
+        Me.TxtCodiceIva.Name = "TxtCodiceIva"
+        Me.TxtCodiceIva.Size = New System.Drawing.Size(68, 20)
+        Me.TxtCodiceIva.TabIndex = 38
         '
         'CodiciIvaBindingSource
         '
@@ -1221,7 +1221,7 @@ Partial Class FrmTellaVik
         '
         Me.GrpboxScontrino.Controls.Add(Me.LblTotaleIva)
         Me.GrpboxScontrino.Controls.Add(Me.LblCortesia1)
-        Me.GrpboxScontrino.Controls.Add(Me.TxtCodeiceIva)
+        Me.GrpboxScontrino.Controls.Add(Me.TxtCodiceIva)
         Me.GrpboxScontrino.Controls.Add(Me.LblCortesia)
         Me.GrpboxScontrino.Controls.Add(CodiceLabel)
         Me.GrpboxScontrino.Location = New System.Drawing.Point(393, 185)
@@ -1433,7 +1433,7 @@ Partial Class FrmTellaVik
     Friend WithEvents CodiciIvaTableAdapter As TellaVik.tellavikdbDataSetTableAdapters.CodiciIvaTableAdapter
     Friend WithEvents CodiciIvaBindingSource As System.Windows.Forms.BindingSource
 
-    Friend WithEvents TxtCodeiceIva As System.Windows.Forms.TextBox
+    Friend WithEvents TxtCodiceIva As System.Windows.Forms.TextBox
     Friend WithEvents LblNomeFile As System.Windows.Forms.Label
     Friend WithEvents BtuCancellaFile As System.Windows.Forms.Button
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon

@@ -312,10 +312,10 @@ Partial Public Class FrmTellaVik
                 If TitoloIva(z) = vbNullString = False Then
 
                     ' The VAT code is looked up with "R" appended. The code then reads the result
-                    ' from TxtCodeiceIva, which must reflect the row just selected.
+                    ' from TxtCodiceIva, which must reflect the row just selected.
                     CodiciIvaTableAdapter.SelezioneIva(TellavikdbDataSet.CodiciIva, TitoloIva(z) & "R")
-                    StrJson = StrJson & """codiceIva"":""" & TxtCodeiceIva.Text & """" & vbNewLine
-                    NomeCodeIva = TxtCodeiceIva.Text
+                    StrJson = StrJson & """codiceIva"":""" & TxtCodiceIva.Text & """" & vbNewLine
+                    NomeCodeIva = TxtCodiceIva.Text
                 End If
 
                 StrJson = StrJson & "},"

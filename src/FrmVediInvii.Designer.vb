@@ -59,7 +59,7 @@ Partial Class FrmVediInvii
         Me.TellavikdbDataSet = New TellaVik.tellavikdbDataSet
         Me.BtuAnnullaInvio = New System.Windows.Forms.Button
         Me.BtuChiudi = New System.Windows.Forms.Button
-        Me.PnlDtettagli = New System.Windows.Forms.Panel
+        Me.PnlDettagli = New System.Windows.Forms.Panel
         Me.PnlTraciati = New System.Windows.Forms.Panel
         Me.BtuSalvaJson = New System.Windows.Forms.Button
         Me.BtuHideJson = New System.Windows.Forms.Button
@@ -132,7 +132,7 @@ Partial Class FrmVediInvii
         Me.GrpboxScontrino = New System.Windows.Forms.GroupBox
         Me.LblTotaleIva = New System.Windows.Forms.Label
         Me.LblCortesia1 = New System.Windows.Forms.Label
-        Me.TxtCodeiceIva = New System.Windows.Forms.TextBox
+        Me.TxtCodiceIva = New System.Windows.Forms.TextBox
         Me.LblCortesia = New System.Windows.Forms.Label
         Me.GrpBoxIntestazione = New System.Windows.Forms.GroupBox
         Me.LblDescrizione = New System.Windows.Forms.Label
@@ -140,7 +140,7 @@ Partial Class FrmVediInvii
         Me.Lblcap = New System.Windows.Forms.Label
         Me.LblLocalita = New System.Windows.Forms.Label
         Me.LblProvincia = New System.Windows.Forms.Label
-        Me.ChkBoxsPrezzoInsibile = New System.Windows.Forms.CheckBox
+        Me.ChkBoxPrezzoInvisibile = New System.Windows.Forms.CheckBox
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         DescrizioneLabel = New System.Windows.Forms.Label
         DataLabel = New System.Windows.Forms.Label
@@ -157,7 +157,7 @@ Partial Class FrmVediInvii
         CType(Me.DtGridScontrini, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ScontrinoBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TellavikdbDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.PnlDtettagli.SuspendLayout()
+        Me.PnlDettagli.SuspendLayout()
         Me.PnlTraciati.SuspendLayout()
         Me.GrpAdE.SuspendLayout()
         Me.GrpBoxAzienda.SuspendLayout()
@@ -463,30 +463,30 @@ Partial Class FrmVediInvii
         Me.BtuChiudi.Text = "Chiudi"
         Me.BtuChiudi.UseVisualStyleBackColor = True
         '
-        'PnlDtettagli
+        'PnlDettagli
         '
-        Me.PnlDtettagli.Controls.Add(Me.PnlTraciati)
-        Me.PnlDtettagli.Controls.Add(Me.GrpAdE)
-        Me.PnlDtettagli.Controls.Add(Me.BtuHide)
-        Me.PnlDtettagli.Controls.Add(TotaleLabel)
-        Me.PnlDtettagli.Controls.Add(Me.TxtTotaleScontrino)
-        Me.PnlDtettagli.Controls.Add(Me.BtuTraciato)
-        Me.PnlDtettagli.Controls.Add(Me.BtuReInvia)
-        Me.PnlDtettagli.Controls.Add(Me.BtuAnnullaInvio)
-        Me.PnlDtettagli.Controls.Add(NumeroLabel)
-        Me.PnlDtettagli.Controls.Add(Me.TxtNumeroScontrino)
-        Me.PnlDtettagli.Controls.Add(OraLabel)
-        Me.PnlDtettagli.Controls.Add(Me.TxtOra)
-        Me.PnlDtettagli.Controls.Add(DataLabel)
-        Me.PnlDtettagli.Controls.Add(Me.TxtData)
-        Me.PnlDtettagli.Controls.Add(DescrizioneLabel)
-        Me.PnlDtettagli.Controls.Add(Me.TxtDescrizioneScontrino)
-        Me.PnlDtettagli.Controls.Add(Me.GroupBox1)
-        Me.PnlDtettagli.Location = New System.Drawing.Point(30, 65)
-        Me.PnlDtettagli.Name = "PnlDtettagli"
-        Me.PnlDtettagli.Size = New System.Drawing.Size(791, 397)
-        Me.PnlDtettagli.TabIndex = 3
-        Me.PnlDtettagli.Visible = False
+        Me.PnlDettagli.Controls.Add(Me.PnlTraciati)
+        Me.PnlDettagli.Controls.Add(Me.GrpAdE)
+        Me.PnlDettagli.Controls.Add(Me.BtuHide)
+        Me.PnlDettagli.Controls.Add(TotaleLabel)
+        Me.PnlDettagli.Controls.Add(Me.TxtTotaleScontrino)
+        Me.PnlDettagli.Controls.Add(Me.BtuTraciato)
+        Me.PnlDettagli.Controls.Add(Me.BtuReInvia)
+        Me.PnlDettagli.Controls.Add(Me.BtuAnnullaInvio)
+        Me.PnlDettagli.Controls.Add(NumeroLabel)
+        Me.PnlDettagli.Controls.Add(Me.TxtNumeroScontrino)
+        Me.PnlDettagli.Controls.Add(OraLabel)
+        Me.PnlDettagli.Controls.Add(Me.TxtOra)
+        Me.PnlDettagli.Controls.Add(DataLabel)
+        Me.PnlDettagli.Controls.Add(Me.TxtData)
+        Me.PnlDettagli.Controls.Add(DescrizioneLabel)
+        Me.PnlDettagli.Controls.Add(Me.TxtDescrizioneScontrino)
+        Me.PnlDettagli.Controls.Add(Me.GroupBox1)
+        Me.PnlDettagli.Location = New System.Drawing.Point(30, 65)
+        Me.PnlDettagli.Name = "PnlDettagli"
+        Me.PnlDettagli.Size = New System.Drawing.Size(791, 397)
+        Me.PnlDettagli.TabIndex = 3
+        Me.PnlDettagli.Visible = False
         '
         'PnlTraciati
         '
@@ -1040,7 +1040,7 @@ Partial Class FrmVediInvii
         '
         Me.GrpboxScontrino.Controls.Add(Me.LblTotaleIva)
         Me.GrpboxScontrino.Controls.Add(Me.LblCortesia1)
-        Me.GrpboxScontrino.Controls.Add(Me.TxtCodeiceIva)
+        Me.GrpboxScontrino.Controls.Add(Me.TxtCodiceIva)
         Me.GrpboxScontrino.Controls.Add(Me.LblCortesia)
         Me.GrpboxScontrino.Controls.Add(CodiceLabel)
         Me.GrpboxScontrino.Location = New System.Drawing.Point(209, 518)
@@ -1069,12 +1069,12 @@ Partial Class FrmVediInvii
         Me.LblCortesia1.TabIndex = 50
         Me.LblCortesia1.Text = "Cortesia1"
         '
-        'TxtCodeiceIva
+        'TxtCodiceIva
         '
-        Me.TxtCodeiceIva.Location = New System.Drawing.Point(88, 71)
-        Me.TxtCodeiceIva.Name = "TxtCodeiceIva"
-        Me.TxtCodeiceIva.Size = New System.Drawing.Size(68, 20)
-        Me.TxtCodeiceIva.TabIndex = 38
+        Me.TxtCodiceIva.Location = New System.Drawing.Point(88, 71)
+        Me.TxtCodiceIva.Name = "TxtCodiceIva"
+        Me.TxtCodiceIva.Size = New System.Drawing.Size(68, 20)
+        Me.TxtCodiceIva.TabIndex = 38
         '
         'LblCortesia
         '
@@ -1150,19 +1150,19 @@ Partial Class FrmVediInvii
         Me.LblProvincia.TabIndex = 48
         Me.LblProvincia.Text = "Provincia"
         '
-        'ChkBoxsPrezzoInsibile
+        'ChkBoxPrezzoInvisibile
         '
-        Me.ChkBoxsPrezzoInsibile.AutoSize = True
-        Me.ChkBoxsPrezzoInsibile.Location = New System.Drawing.Point(113, 19)
-        Me.ChkBoxsPrezzoInsibile.Name = "ChkBoxsPrezzoInsibile"
-        Me.ChkBoxsPrezzoInsibile.Size = New System.Drawing.Size(101, 17)
-        Me.ChkBoxsPrezzoInsibile.TabIndex = 18
-        Me.ChkBoxsPrezzoInsibile.Text = "Prezzo Invisibile"
-        Me.ChkBoxsPrezzoInsibile.UseVisualStyleBackColor = True
+        Me.ChkBoxPrezzoInvisibile.AutoSize = True
+        Me.ChkBoxPrezzoInvisibile.Location = New System.Drawing.Point(113, 19)
+        Me.ChkBoxPrezzoInvisibile.Name = "ChkBoxPrezzoInvisibile"
+        Me.ChkBoxPrezzoInvisibile.Size = New System.Drawing.Size(101, 17)
+        Me.ChkBoxPrezzoInvisibile.TabIndex = 18
+        Me.ChkBoxPrezzoInvisibile.Text = "Prezzo Invisibile"
+        Me.ChkBoxPrezzoInvisibile.UseVisualStyleBackColor = True
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.ChkBoxsPrezzoInsibile)
+        Me.GroupBox1.Controls.Add(Me.ChkBoxPrezzoInvisibile)
         Me.GroupBox1.Controls.Add(Me.BtuStampa)
         Me.GroupBox1.Location = New System.Drawing.Point(486, 84)
         Me.GroupBox1.Name = "GroupBox1"
@@ -1183,7 +1183,7 @@ Partial Class FrmVediInvii
         Me.Controls.Add(Me.DbGridTestaScontrino)
         Me.Controls.Add(Me.DbGridRigheScontrino)
         Me.Controls.Add(Me.GrpBoxAzienda)
-        Me.Controls.Add(Me.PnlDtettagli)
+        Me.Controls.Add(Me.PnlDettagli)
         Me.Controls.Add(Me.BtuChiudi)
         Me.Controls.Add(Me.DtGridScontrini)
         Me.Controls.Add(Me.BtuRipristinarecord)
@@ -1192,8 +1192,8 @@ Partial Class FrmVediInvii
         CType(Me.DtGridScontrini, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ScontrinoBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TellavikdbDataSet, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.PnlDtettagli.ResumeLayout(False)
-        Me.PnlDtettagli.PerformLayout()
+        Me.PnlDettagli.ResumeLayout(False)
+        Me.PnlDettagli.PerformLayout()
         Me.PnlTraciati.ResumeLayout(False)
         Me.PnlTraciati.PerformLayout()
         Me.GrpAdE.ResumeLayout(False)
@@ -1223,7 +1223,7 @@ Partial Class FrmVediInvii
     Friend WithEvents ScontrinoTableAdapter As TellaVik.tellavikdbDataSetTableAdapters.scontrinoTableAdapter
     Friend WithEvents BtuAnnullaInvio As System.Windows.Forms.Button
     Friend WithEvents BtuChiudi As System.Windows.Forms.Button
-    Friend WithEvents PnlDtettagli As System.Windows.Forms.Panel
+    Friend WithEvents PnlDettagli As System.Windows.Forms.Panel
     Friend WithEvents GrpAdE As System.Windows.Forms.GroupBox
     Friend WithEvents LblAdE As System.Windows.Forms.Label
     Friend WithEvents TxtErrore As System.Windows.Forms.TextBox
@@ -1295,7 +1295,7 @@ Partial Class FrmVediInvii
     Friend WithEvents GrpboxScontrino As System.Windows.Forms.GroupBox
     Friend WithEvents LblTotaleIva As System.Windows.Forms.Label
     Friend WithEvents LblCortesia1 As System.Windows.Forms.Label
-    Friend WithEvents TxtCodeiceIva As System.Windows.Forms.TextBox
+    Friend WithEvents TxtCodiceIva As System.Windows.Forms.TextBox
     Friend WithEvents LblCortesia As System.Windows.Forms.Label
     Friend WithEvents GrpBoxIntestazione As System.Windows.Forms.GroupBox
     Friend WithEvents LblDescrizione As System.Windows.Forms.Label
@@ -1322,5 +1322,5 @@ Partial Class FrmVediInvii
     Friend WithEvents NoteDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents IDScontrinoDataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents ChkBoxsPrezzoInsibile As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBoxPrezzoInvisibile As System.Windows.Forms.CheckBox
 End Class

@@ -38,14 +38,8 @@ Public Class FrmVediInvii
     ''' ID, and LblId then receives the IDScontrino that the print routine converts to an Integer.
     ''' Both handlers follow the cell's click: Mono raises no content click for text cells.
     ''' </summary>
-    Private Sub DtGridScontrini_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DtGridScontrini.CellClick
-        Dim vdescrizione_informazione As String = ""
-
-        Dim id, val, vriga_selezionata, vcella_selezionata As Integer
-        Dim vprogressivo1 As String
-        vprogressivo1 = ""
-        vriga_selezionata = e.RowIndex.ToString
-        vcella_selezionata = e.ColumnIndex.ToString
+    Private Sub DtGridScontrini_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DtGridScontrini.CellClick
+        Dim id, val As Integer
         id = DtGridScontrini.CurrentRow.Cells(0).Value
         Me.ScontrinoTableAdapter.ScontrinoId(Me.TellavikdbDataSet.scontrino, id)
         val = DtGridScontrini.CurrentRow.Cells(17).Value.ToString
@@ -54,11 +48,11 @@ Public Class FrmVediInvii
     End Sub
 
     '************************SELEZIONE SCONTRINO**********************
-    Private Sub DtGridScontrini_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DtGridScontrini.CellDoubleClick
+    Private Sub DtGridScontrini_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DtGridScontrini.CellDoubleClick
         ' The bound controls already show the current row. OK or KO comes from errore, and any
         ' cancellation progressivo then overrides either with ANN, so this order sets the
         ' precedence.
-        PnlDtettagli.Visible = True
+        PnlDettagli.Visible = True
         '************************INdicazione AdE*******************************
         If TxtErrore.Text = "0" Then
             LblAdE.BackColor = Color.Green
@@ -84,7 +78,7 @@ Public Class FrmVediInvii
     ''' </summary>
     Private Sub BtuHide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtuHide.Click
         Me.ScontrinoTableAdapter.Fill(Me.TellavikdbDataSet.scontrino)
-        PnlDtettagli.Visible = False
+        PnlDettagli.Visible = False
     End Sub
 
     Private Sub BtuTraciato_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtuTraciato.Click
@@ -156,17 +150,15 @@ Public Class FrmVediInvii
     Private Sub leggirisposta(ByVal risposta As String, ByVal operazione As String, ByVal progressivo As String)
 
         'elabora messagigio JSON dall'API
-        Dim json2decode As String = risposta
         Dim jo As JObject
         Try
-            jo = JObject.Parse(json2decode)
+            jo = JObject.Parse(risposta)
         Catch ex As Newtonsoft.Json.JsonReaderException
             MsgBox(risposta, MsgBoxStyle.Critical, "Gestione errori")
             Exit Sub
         End Try
         Dim errorMessage As String = ""
         Dim errorCode As String = ""
-        Dim deviceName As String = ""
         Dim data As String = ""
         Dim progressivoann, dataann As String
         progressivoann = ""
@@ -225,11 +217,11 @@ Public Class FrmVediInvii
 
     End Sub
 
-    Private Sub PnlDtettagli_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PnlDtettagli.Paint
+    Private Sub PnlDettagli_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PnlDettagli.Paint
 
     End Sub
 
-    Private Sub ErroreTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtErrore.TextChanged
+    Private Sub TxtErrore_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtErrore.TextChanged
 
     End Sub
 
@@ -431,7 +423,7 @@ Public Class FrmVediInvii
             descrizione = Mid(DbGridRigheScontrino.Rows(i).Cells(1).Value, 1, profileX)
             prezzo = FormatNumber(DbGridRigheScontrino.Rows(i).Cells(6).Value, 2).ToString
             prezzounitario = FormatNumber(DbGridRigheScontrino.Rows(i).Cells(5).Value, 2).ToString
-            If ChkBoxsPrezzoInsibile.Checked = True Then
+            If ChkBoxPrezzoInvisibile.Checked = True Then
                 'imposto il prezzo invisibile per gli scontrini da contare
                 prezzounitario = "-------"
                 prezzo = "-------"
@@ -474,7 +466,7 @@ Public Class FrmVediInvii
         resto = FormatNumber(DbGridTestaScontrino.Rows(0).Cells(8).Value, 2).ToString
         scontrincodescrizione = FormatNumber(DbGridTestaScontrino.Rows(0).Cells(11).Value, 2).ToString
         elettronico = FormatNumber(DbGridTestaScontrino.Rows(0).Cells(13).Value, 2).ToString
-        If ChkBoxsPrezzoInsibile.Checked = True Then
+        If ChkBoxPrezzoInvisibile.Checked = True Then
             'imposto il prezzo invisibile per gli scontrini da contare
             totalebuono = "----------"
             importo = "----------"

@@ -21,7 +21,7 @@ Public Class VediInviiTests
             GetType(DataGridView).GetMethod(evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vedi.DtGridScontrini, {New DataGridViewCellEventArgs(1, 0)})
         Next
         Assert.Equal("2", vedi.LblId.Text)
-        Assert.True(vedi.PnlDtettagli.Visible)
+        Assert.True(vedi.PnlDettagli.Visible)
         Assert.Equal("OK", vedi.LblAdE.Text)
         Return vedi
     End Function
@@ -61,7 +61,7 @@ Public Class VediInviiTests
     Public Sub RistampaConPrezziEInvisibili()
         Dim vedi = InviatoEAperto()
         Clicca(vedi.BtuStampa)
-        vedi.ChkBoxsPrezzoInsibile.Checked = True
+        vedi.ChkBoxPrezzoInvisibile.Checked = True
         Clicca(vedi.BtuStampa)
         Dim fogli = Stampe(2)
         For Each testo In {"CAFFE", "CORNETTO", "2,40", "TOTALE COMPLESSIVO", "3,75", "registrato all'agenzia", vedi.TxtProgressivo.Text}
