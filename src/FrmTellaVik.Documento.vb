@@ -132,7 +132,7 @@ Partial Public Class FrmTellaVik
         Dim PiedeRight As Integer = 15
         Dim MarginRight As Integer = 10
         Dim lunghezzadescrizione As Integer = 35
-        Dim lunghezzasostituzioni1 As Integer = 45
+        Dim LunghezzaRiga As Integer = 45
 
         ' A value of "58" in LblColonne selects the narrow roll layout, with smaller fonts, a
         ' wider right margin and shorter truncation lengths. Any other text keeps the defaults
@@ -146,7 +146,7 @@ Partial Public Class FrmTellaVik
             PiedeRight = 40
             MarginRight = 0
             lunghezzadescrizione = 20
-            lunghezzasostituzioni1 = 32
+            LunghezzaRiga = 32
         End If
 
         Dim PrintFont As Font
@@ -157,7 +157,6 @@ Partial Public Class FrmTellaVik
         Dim StrPrezzo As String = ""
         Dim StrPrezzo1 As String = ""
         Dim StrImponibile As String = ""
-        Dim StrDita As String = ""
         Dim StrContanti As String = ""
         Dim StrResto As String = ""
         Dim StrElettronico As String = ""
@@ -178,12 +177,12 @@ Partial Public Class FrmTellaVik
         Dim Str7 As String
 
 
-        ' Mid cuts each header line to lunghezzasostituzioni1 characters (45, or 32 on the 58
+        ' Mid cuts each header line to LunghezzaRiga characters (45, or 32 on the 58
         ' roll). Shorter text is returned whole.
-        Str1 = Mid(LblDenominazione.Text, 1, lunghezzasostituzioni1)
-        Str2 = Mid(LblDescrizione.Text, 1, lunghezzasostituzioni1)
-        Str3 = Mid(LblVia.Text, 1, lunghezzasostituzioni1)
-        Str4 = Mid(Lblcap.Text & " " & LblLocalita.Text & " " & LblProvincia.Text, 1, lunghezzasostituzioni1)
+        Str1 = Mid(LblDenominazione.Text, 1, LunghezzaRiga)
+        Str2 = Mid(LblDescrizione.Text, 1, LunghezzaRiga)
+        Str3 = Mid(LblVia.Text, 1, LunghezzaRiga)
+        Str4 = Mid(Lblcap.Text & " " & LblLocalita.Text & " " & LblProvincia.Text, 1, LunghezzaRiga)
         ' The VAT number line is not truncated, so a long value can run past the paper edge.
         Str5 = "Part. Iva " & LblPartitaIva.Text
         Str6 = "STAMPA di  RIEPILOGO"
@@ -288,7 +287,6 @@ Partial Public Class FrmTellaVik
         ' the 58 roll PiedeRight is 40, which moves amounts further from the edge.
         PosizionePrezzo = ((e.PageSettings.PaperSize.Width - Str11_w - PiedeRight))
         e.Graphics.DrawString("PREZZO(€)", PrintFont, Brushes.Black, PosizionePrezzo, Spostamento_Y)
-        Dim Posizione_Guida As Integer = PosizionePrezzo
 
         Dim PosizionePrezzoIva As Integer = PosizionePrezzo
         Str11_w = e.Graphics.MeasureString("IVA", PrintFont).Width

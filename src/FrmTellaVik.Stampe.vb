@@ -7,17 +7,13 @@ Partial Public Class FrmTellaVik
     Inherits System.Windows.Forms.Form
 
     Private Sub PrtErrore_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrtErrore.PrintPage
-        Dim Rigainizio As Integer
         Dim LeftMargin As Integer
-        Dim rigaFineIntestazione As Integer
-        Dim Rigataperprova As Integer
-        Dim rigastampapreconto As Integer
-        Dim Intestazione As String
+        Dim LunghezzaRiga As Integer
+        Dim Indirizzo As String
         Dim Denominazione As String
-        Dim Sede As String
+        Dim Insegna As String
         Dim CapLocalitaProvincia As String
         Dim PartitaIva As String
-        Dim TipoScontrino As String
         Dim PrintFont As Drawing.Font
         Dim Font As String = "Courier Narrow"
         Dim FontSizerow0 As Integer
@@ -39,10 +35,7 @@ Partial Public Class FrmTellaVik
         FontSizerow0 = 12
         FontSizerigaStampaPreconto = 10
         LeftMargin = 15
-        Rigainizio = 15
-        Rigataperprova = 10
-        rigaFineIntestazione = 35
-        rigastampapreconto = 45
+        LunghezzaRiga = 45
 
         ' Only the exact text "58" selects the narrow layout. Any other value, including empty,
         ' keeps the wide settings set above.
@@ -52,28 +45,23 @@ Partial Public Class FrmTellaVik
             FontSizerow0 = 11
             FontSizerigaStampaPreconto = 9
             LeftMargin = 5
-            Rigainizio = 5
-            Rigataperprova = 0
-            rigaFineIntestazione = 20
-            rigastampapreconto = 32
+            LunghezzaRiga = 32
         End If
 
-        ' Mid cuts each header line to rigastampapreconto characters, 45 wide or 32 narrow.
+        ' Mid cuts each header line to LunghezzaRiga characters, 45 wide or 32 narrow.
         ' Shorter text passes through unchanged.
-        Denominazione = Mid(LblDenominazione.Text, 1, rigastampapreconto)
+        Denominazione = Mid(LblDenominazione.Text, 1, LunghezzaRiga)
 
-        Sede = Mid(LblDescrizione.Text, 1, rigastampapreconto)
+        Insegna = Mid(LblDescrizione.Text, 1, LunghezzaRiga)
 
-        Intestazione = Mid(LblVia.Text, 1, rigastampapreconto)
+        Indirizzo = Mid(LblVia.Text, 1, LunghezzaRiga)
 
-        CapLocalitaProvincia = Mid(Lblcap.Text & " " & LblLocalita.Text & " " & LblProvincia.Text, 1, rigastampapreconto)
+        CapLocalitaProvincia = Mid(Lblcap.Text & " " & LblLocalita.Text & " " & LblProvincia.Text, 1, LunghezzaRiga)
 
-        ' The VAT line is not cut to rigastampapreconto like the other header lines.
+        ' The VAT line is not cut to LunghezzaRiga like the other header lines.
         PartitaIva = "Part. Iva " & LblPartitaIva.Text
 
-        TipoScontrino = "DOCUMENTO COMMERCIALE"
 
-        Dim SecondLine As String = "di vendita o prestazione"
 
         e.Graphics.TextRenderingHint =
         System.Drawing.Text.TextRenderingHint.AntiAlias
@@ -95,17 +83,17 @@ Partial Public Class FrmTellaVik
         ' righestra is an Integer, so each step is rounded: a row height of 13 gives 13 * 1.2 =
         ' 15.6, which adds 16.
         righestra += sngRowHeight * Interlinea
-        Xcentrato = (e.PageSettings.PaperSize.Width - e.Graphics.MeasureString(Sede, PrintFont).Width) / 2
+        Xcentrato = (e.PageSettings.PaperSize.Width - e.Graphics.MeasureString(Insegna, PrintFont).Width) / 2
 
-        e.Graphics.DrawString(Sede, PrintFont, Brushes.Black, Xcentrato, righestra, New System.Drawing.StringFormat())
+        e.Graphics.DrawString(Insegna, PrintFont, Brushes.Black, Xcentrato, righestra, New System.Drawing.StringFormat())
         sngRowHeight = Me.Font.GetHeight(e.Graphics)
         righestra += sngRowHeight * Interlinea
 
 
         'Via Città
         PrintFont = New Drawing.Font(Font, FontSizeVia, FontStyle.Bold)
-        Xcentrato = (e.PageSettings.PaperSize.Width - e.Graphics.MeasureString(Intestazione, PrintFont).Width) / 2
-        e.Graphics.DrawString(Intestazione, PrintFont, Brushes.Black, Xcentrato, righestra, New System.Drawing.StringFormat())
+        Xcentrato = (e.PageSettings.PaperSize.Width - e.Graphics.MeasureString(Indirizzo, PrintFont).Width) / 2
+        e.Graphics.DrawString(Indirizzo, PrintFont, Brushes.Black, Xcentrato, righestra, New System.Drawing.StringFormat())
         sngRowHeight = Me.Font.GetHeight(e.Graphics)
         righestra += sngRowHeight * Interlinea
 
@@ -164,26 +152,19 @@ Partial Public Class FrmTellaVik
     Private Sub PrtRicevuta_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrtRicevuta.PrintPage
 
 
-        Dim Rigainizio As Integer
         Dim LeftMargin As Integer
-        Dim rigaFineIntestazione As Integer
-        Dim Rigataperprova As Integer
-        Dim rigastampapreconto As Integer
-        Dim Intestazione As String
+        Dim LunghezzaRiga As Integer
+        Dim Indirizzo As String
         Dim Denominazione As String
-        Dim Sede As String
+        Dim Insegna As String
         Dim CapLocalitaProvincia As String
         Dim PartitaIva As String
         Dim TipoScontrino As String
         Dim PrintFont As Drawing.Font
         Dim Font As String = "Courier Narrow"
         Dim FontSizerow0 As Integer
-        Dim FontSizeIntestazione As Integer
         Dim FontSizeDenominazione As Integer
-        Dim FontSizeVia As Integer
         Dim FontSizePartitaIva As Integer
-        Dim FontSizeTipoScontrino As Integer
-        Dim FontSizerigaStampaPreconto As Integer
         Dim righestra As Integer = 5
         Dim Interlinea As Single = 1.2
 
@@ -195,68 +176,38 @@ Partial Public Class FrmTellaVik
 
 
         Dim RigaAttuale1 As String = ""
-        Dim RigaAttuale2 As String = ""
-        Dim RigaAttuale3 As String = ""
-        Dim RigaAttuale4 As String = ""
-        Dim RigaAttuale5 As String = ""
 
-        Dim PiccolaAttuale1 As String = ""
-        Dim PiccolaAttuale2 As String = ""
-        Dim PiccolaAttuale3 As String = ""
-        Dim PiccolaAttuale4 As String = ""
-        Dim PiccolaAttuale5 As String = ""
 
-        Dim Intestazione1 As String = ""
-        Dim Intestazione2 As String = ""
-        Dim Intestazione3 As String = ""
-        Dim Intestazione4 As String = ""
-        Dim Intestazione5 As String = ""
         'setto la dimensione del font
-        FontSizeIntestazione = 11
         FontSizeDenominazione = 11
-        FontSizeVia = 10
         FontSizePartitaIva = 10
-        FontSizeTipoScontrino = 11
         FontSizerow0 = 11
-        FontSizerigaStampaPreconto = 9
-        Rigainizio = 15
         LeftMargin = 15
-        Rigataperprova = 10
-        rigaFineIntestazione = 35
-        rigastampapreconto = 45
+        LunghezzaRiga = 45
 
         ' The narrow layout shrinks every font and cuts lines to 32 characters. Each header line
         ' must fit about 58 mm of paper at these sizes.
         If LblColonne.Text = "58" Then
-            FontSizeIntestazione = 8
             FontSizeDenominazione = 8
-            FontSizeVia = 8
             FontSizePartitaIva = 8
-            FontSizeTipoScontrino = 7
             FontSizerow0 = 7
-            FontSizerigaStampaPreconto = 7
-            Rigainizio = 5
             LeftMargin = 5
-            Rigataperprova = 0
-            rigaFineIntestazione = 20
-            rigastampapreconto = 32
+            LunghezzaRiga = 32
         End If
 
         sngRowHeight = Me.Font.GetHeight(e.Graphics)
 
 
         'Insegna e.SecondLine
-        Denominazione = Mid(LblDenominazione.Text, 1, rigastampapreconto)
+        Denominazione = Mid(LblDenominazione.Text, 1, LunghezzaRiga)
 
-        Sede = Mid(LblDescrizione.Text, 1, rigastampapreconto)
+        Insegna = Mid(LblDescrizione.Text, 1, LunghezzaRiga)
 
-        Intestazione = Mid(LblVia.Text, 1, rigastampapreconto)
+        Indirizzo = Mid(LblVia.Text, 1, LunghezzaRiga)
 
-        CapLocalitaProvincia = Mid(Lblcap.Text & " " & LblLocalita.Text & " " & LblProvincia.Text, 1, rigastampapreconto)
+        CapLocalitaProvincia = Mid(Lblcap.Text & " " & LblLocalita.Text & " " & LblProvincia.Text, 1, LunghezzaRiga)
 
         PartitaIva = "Part. Iva " & LblPartitaIva.Text
-        Dim Valore As String
-        Valore = vbNullString
 
         TipoScontrino = "STAMPA PRECONTO"
 
@@ -275,16 +226,16 @@ Partial Public Class FrmTellaVik
         righestra += sngRowHeight * Interlinea
 
         ' Measured and drawn with the bold name font still in PrintFont, not the address font.
-        Xcentrato = (e.PageSettings.PaperSize.Width - e.Graphics.MeasureString(Sede, PrintFont).Width - LeftMargin) / 2
-        e.Graphics.DrawString(Sede, PrintFont, Brushes.Black, Xcentrato, righestra, New System.Drawing.StringFormat())
+        Xcentrato = (e.PageSettings.PaperSize.Width - e.Graphics.MeasureString(Insegna, PrintFont).Width - LeftMargin) / 2
+        e.Graphics.DrawString(Insegna, PrintFont, Brushes.Black, Xcentrato, righestra, New System.Drawing.StringFormat())
         sngRowHeight = Me.Font.GetHeight(e.Graphics)
         righestra += sngRowHeight * Interlinea
 
 
         'Via Città
         PrintFont = New Drawing.Font(Font, FontSizerow0, FontStyle.Bold)
-        Xcentrato = (e.PageSettings.PaperSize.Width - e.Graphics.MeasureString(Intestazione, PrintFont).Width - LeftMargin) / 2
-        e.Graphics.DrawString(Intestazione, PrintFont, Brushes.Black, Xcentrato, righestra, New System.Drawing.StringFormat())
+        Xcentrato = (e.PageSettings.PaperSize.Width - e.Graphics.MeasureString(Indirizzo, PrintFont).Width - LeftMargin) / 2
+        e.Graphics.DrawString(Indirizzo, PrintFont, Brushes.Black, Xcentrato, righestra, New System.Drawing.StringFormat())
         sngRowHeight = Me.Font.GetHeight(e.Graphics)
         righestra += sngRowHeight * Interlinea
 

@@ -255,7 +255,7 @@ Public Class FrmVediInvii
         Dim profileX As Integer = 35 'dimensione di X riga di caratteri en spazi da scorrere
         Dim col_end As Integer = 45  'colonna di fine caratteri
         '-----------------------------------
-        Dim align, alignless, alignmore As Integer
+        Dim align, alignless As Integer
 
         '************************************************************************************
         If LblColonne.Text = "58" Then
@@ -273,13 +273,12 @@ Public Class FrmVediInvii
             col_end = 32
         End If
         '*********************************************************
-        Dim descrizione, quantita, prezzo, prezzounitario, Prezzo_Scontrino As String
+        Dim descrizione, quantita, prezzo, prezzounitario As String
         Dim totalebuono, importo, contante, resto, scontrincodescrizione, elettronico As String
         Dim txtscontrino, scontrinoriga, nscontrino, datascontrino, scontrinodescrizione As String
         descrizione = ""
         quantita = ""
         prezzo = ""
-        Prezzo_Scontrino = ""
         importo = ""
         contante = ""
         resto = ""
@@ -397,7 +396,6 @@ Public Class FrmVediInvii
         ' that x, moved left by the IVA width plus distanza_iva.
         align = CInt((sngPageWidth69 - sngTextWidth69 - margine_prezzo))
         e.Graphics.DrawString("PREZZO(€)", schontrinofont, Brushes.Black, align, valign, New StringFormat)
-        alignmore = align
         Dim sngPageWidth60 As Single = align
         Dim sngTextWidth60 As Single = e.Graphics.MeasureString("IVA", schontrinofont).Width
         align = CInt(sngPageWidth60 - sngTextWidth60 - distanza_iva)
