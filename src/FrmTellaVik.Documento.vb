@@ -46,7 +46,7 @@ Partial Public Class FrmTellaVik
     ''' </summary>
     Private Sub BtuCancellaFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtuCancellaFile.Click
         My.Computer.FileSystem.DeleteFile(Percorso + LblNomeFile.Text)
-        MsgBox("Scontrino cancelalto con successo", 64, "Gestione Invii")
+        MsgBox("Scontrino cancelalto con successo", MsgBoxStyle.Information, "Gestione Invii")
         BtuCancellaFile.Enabled = False
         ControllaFile()
     End Sub

@@ -54,7 +54,7 @@ Partial Public Class FrmTellaVik
                 Loop
                 Exit1 = 1
             ElseIf J = 1 Then
-                Intestazione = Intestazione & riga & Chr(13) & Chr(10)
+                Intestazione = Intestazione & riga & vbCrLf
             Else
                 Comando = riga
             End If

@@ -121,10 +121,10 @@ Public Class FrmVediInvii
         'sostituisco la virgola con il punto
         Dim totalecorretto As String = Replace(TxtTotaleScontrino.Text, ",", ".", , , vbBinaryCompare)
         msgbox_confema = MsgBox("Si conferma l'annullamento dello scontrino selezionato", MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical, "Annulamento Invii")
-        ' MsgBoxResult.Ok is 1. Both prompts must be answered OK before anything is sent.
-        If msgbox_confema = 1 Then
+        ' Both prompts must be answered OK before anything is sent.
+        If msgbox_confema = MsgBoxResult.Ok Then
             msgbox_confema = MsgBox("Si procede all'annulamento dello scontrino" & progressivo, MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "Annulamento Invii")
-            If msgbox_confema = 1 Then
+            If msgbox_confema = MsgBoxResult.Ok Then
                 ' Values are concatenated unescaped, so progressivo must not contain a double
                 ' quote. The total is sent with a dot decimal, for example "12,50" becomes
                 ' "12.50".
