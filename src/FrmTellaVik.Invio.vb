@@ -29,8 +29,8 @@ Partial Public Class FrmTellaVik
         Dim TipoPagamento As String
         Dim Intestazione As String
         Dim Comando As String
-        Dim Exit1 As Integer
-        Dim Exit2 As Integer
+        Dim RigaLetta As Integer
+        Dim VirgolettaAperta As Integer
         Dim ScontoPercentuale As String
         Dim ValoreSconto As String
 
@@ -52,7 +52,7 @@ Partial Public Class FrmTellaVik
                     If c = 34 Then Exit Do
                     CodiceLotteria = CodiceLotteria & Chr(c)
                 Loop
-                Exit1 = 1
+                RigaLetta = 1
             ElseIf J = 1 Then
                 Intestazione = Intestazione & riga & vbCrLf
             Else
@@ -67,7 +67,7 @@ Partial Public Class FrmTellaVik
                 If c = 42 Then Exit Do
                 ScontoPercentuale = ScontoPercentuale & Chr(c)
             Loop
-            Exit1 = 1
+            RigaLetta = 1
         End If
         If Mid(riga, 1, 2) = "0M" Then
             Do
@@ -98,22 +98,22 @@ a:                  i = i + 1
                     Loop
                 End If
             Loop
-            Exit1 = 1
+            RigaLetta = 1
         End If
-        If Exit1 = 0 Then
+        If RigaLetta = 0 Then
             i = riga.Length
             If Mid(riga, i, 1) = "R" Then
                 i = 0
-                Exit2 = 0
+                VirgolettaAperta = 0
                 Do While i <> riga.Length
                     i = i + 1
                     strChar = Mid(riga, i, 1)
                     If Asc(strChar) = 34 Then
-                        If Exit2 = 0 Then
-                            Exit2 = 1
+                        If VirgolettaAperta = 0 Then
+                            VirgolettaAperta = 1
                             Continue Do
                         Else
-                            Exit2 = 0
+                            VirgolettaAperta = 0
                             Exit Do
                         End If
                     End If

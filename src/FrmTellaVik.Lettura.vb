@@ -79,11 +79,11 @@ Partial Public Class FrmTellaVik
         Dim Lotteria As String = ""
         Dim Codicelotteria As String = ""
         Dim ScontoQuantita As Double = 0
-        Dim PagI As String = ""
-        Dim PagD As String = ""
+        Dim NonRiscossoPrestazioni As String = ""
+        Dim Ticket As String = ""
         Dim Contante As String = ""
         Dim NonRiscosso As Double = 0
-        Dim NonRiscossoCrea As String = ""
+        Dim NonRiscossoCredito As String = ""
         Dim ImportoContante As Double = 0
         Dim Messaggi As String = ""
         Dim UltimoProdotto As Integer
@@ -237,8 +237,8 @@ Partial Public Class FrmTellaVik
 
                     ' Field 9 is the ticket amount, kept apart from the electronic Payment.
                     If prod(9).Length > 0 Then
-                        PagD = (CInt(prod(9)) / 100).ToString
-                        Pagam = PagD
+                        Ticket = (CInt(prod(9)) / 100).ToString
+                        Pagam = Ticket
                     End If
 
                     If prod(10).Length > 0 Then
@@ -246,11 +246,11 @@ Partial Public Class FrmTellaVik
                     End If
 
                     If prod(11).Length > 0 Then
-                        PagI = (CInt(prod(11)) / 100).ToString
+                        NonRiscossoPrestazioni = (CInt(prod(11)) / 100).ToString
                     End If
 
                     If prod(12).Length > 0 Then
-                        NonRiscossoCrea = (CInt(prod(12)) / 100).ToString
+                        NonRiscossoCredito = (CInt(prod(12)) / 100).ToString
                     End If
 
                     If prod(13).Length > 0 Then
@@ -371,11 +371,11 @@ Partial Public Class FrmTellaVik
                 Resto = Resto - Payment
             End If
 
-            If PagD.Length <> 0 Then
-                StrJson = StrJson & """pagamentoTicket"":""" & Replace(PagD, ",", ".") & """," & vbNewLine
-                ImportoPagato = ImportoPagato + PagD
+            If Ticket.Length <> 0 Then
+                StrJson = StrJson & """pagamentoTicket"":""" & Replace(Ticket, ",", ".") & """," & vbNewLine
+                ImportoPagato = ImportoPagato + Ticket
                 ImportoPagatoN = Prezzo - ImportoPagato
-                Resto = Resto - PagD
+                Resto = Resto - Ticket
             End If
 
 
@@ -383,14 +383,14 @@ Partial Public Class FrmTellaVik
                 StrJson = StrJson & """numeroTicket"":""" & NumeroTicket & """," & vbNewLine
             End If
 
-            If PagI.Length > 0 Then
-                StrJson = StrJson & """nonRiscossoPrestazioni"":""" & Replace(PagI, ",", ".") & """," & vbNewLine
+            If NonRiscossoPrestazioni.Length > 0 Then
+                StrJson = StrJson & """nonRiscossoPrestazioni"":""" & Replace(NonRiscossoPrestazioni, ",", ".") & """," & vbNewLine
             End If
 
 
-            If NonRiscossoCrea.Length > 0 Then
-                StrJson = StrJson & """nonRiscossoCredito"":""" & Replace(NonRiscossoCrea, ",", ".") & """," & vbNewLine
-                NonRiscosso = NonRiscossoCrea
+            If NonRiscossoCredito.Length > 0 Then
+                StrJson = StrJson & """nonRiscossoCredito"":""" & Replace(NonRiscossoCredito, ",", ".") & """," & vbNewLine
+                NonRiscosso = NonRiscossoCredito
             Else
                 NonRiscosso = 0
             End If
