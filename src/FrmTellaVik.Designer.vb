@@ -1373,6 +1373,7 @@ Partial Class FrmTellaVik
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents EsciToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RipristinaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BtuChiudi As System.Windows.Forms.Button
     Friend WithEvents TimerVal As System.Windows.Forms.NumericUpDown
     Friend WithEvents BtuTimer As System.Windows.Forms.Button

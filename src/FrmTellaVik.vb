@@ -28,7 +28,8 @@ Partial Public Class FrmTellaVik
 
     ''' <summary>
     ''' Mono raises Load again each time the window handle is recreated, as a change of
-    ''' ShowInTaskbar does (AttivaServer, BtuChiudi); .NET raises it once. FrmTellaVik_Load runs once.
+    ''' ShowInTaskbar does (AttivaServer, BtuChiudi); .NET raises it once. FrmTellaVik_Load runs
+    ''' once.
     ''' </summary>
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
         If Caricato Then Exit Sub
@@ -72,7 +73,4 @@ Partial Public Class FrmTellaVik
 
     'Richiesto da Progettazione Windows Form
     Private components As System.ComponentModel.IContainer
-
-    Friend WithEvents StopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-
 End Class

@@ -113,6 +113,7 @@ Public Class InvioTests
         Assert.Equal({7L, 40L}, Esegui("SELECT tempo, numero FROM configura").Single())
         Assert.Equal({"Aggiornamento avvenuto con successo", "Aggiornamento avvenuto con successo"}, Messaggi)
     End Sub
+
     <Fact>
     Public Sub DopoDisattivaIlDocumentoSeguenteNonSovrascriveIlPrecedente()
         Configura()
