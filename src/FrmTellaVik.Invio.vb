@@ -528,11 +528,6 @@ a:                  i = i + 1
                     Exit Sub
                 Case "smartsale"
                     Progressivo = JSO.Item("progressivo").ToString
-                    If JSO.Item("data") IsNot Nothing Then
-                        data = JSO.Item("data").ToString
-                    Else
-                        data = Now()
-                    End If
                     totale = JSO.Item("totale").ToString
                     Lblprogressivo.Text = Progressivo
                     Lbldata.Text = data
